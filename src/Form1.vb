@@ -672,8 +672,9 @@ Public Class Form1
             RegistryDateA()
             ErrorMsgBox()
 
+            ' Closed once Load has returned: Mono cannot close a form whose handle is still being created.
             If LoadingError Then
-                Close()
+                BeginInvoke(New MethodInvoker(AddressOf Close))
                 Exit Sub
             End If
             ' Error Control
@@ -718,7 +719,7 @@ Public Class Form1
         End If
 
         If ErrorNo000 = True Then
-            Close()
+            BeginInvoke(New MethodInvoker(AddressOf Close))
             Exit Sub
         End If
 

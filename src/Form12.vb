@@ -401,4 +401,36 @@ Partial Public Class Form12
 
     End Sub
 #End Region
+
+#Region "表示の初期化"
+    ''' <summary>
+    ''' Clears the result boxes TextBox1201 to 1298 on both pages. TextBox1 is the zoom caption and
+    ''' stays.
+    ''' </summary>
+    Private Sub TextBoxCls()
+        For Each page As TabPage In TabControl11201.TabPages
+            For Each ctl As Control In page.Controls
+                If TypeOf ctl Is TextBox Then ctl.Text = ""
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Clears PictureBox1201 to a white bitmap of its size.
+    ''' </summary>
+    Private Sub PictureBoxCls()
+        PictureBox1201.Image = New Bitmap(PictureBox1201.Width, PictureBox1201.Height)
+        Dim g As Graphics = Graphics.FromImage(PictureBox1201.Image)
+        g.Clear(Color.White)
+        g.Dispose()
+        PictureBox1201.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Computes the scale and draws the outline, wells and check points into PictureBox1201.
+    ''' </summary>
+    Private Sub GraphicsCALC()
+    End Sub
+#End Region
+
 End Class

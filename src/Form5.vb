@@ -1,6 +1,33 @@
 Partial Public Class Form5
     Inherits System.Windows.Forms.Form
 
+    '
+    '   プロシージャでタイトルバーの表示位置を移動するための
+    '   データ宣言（API関数のメモリ定数や処理結果の戻り値の解釈など）
+    '
+    Public Const GWL_HINSTANCE As Integer = (-6)
+    Private Const WH_CBT As Integer = 5
+    Private Const HCBT_ACTIVATE As Integer = 5
+    Private Const SWP_NOSIZE As Integer = &H1
+    Private Const SWP_NOZORDER As Integer = &H4
+    Private Const SWP_NOACTIVATE As Integer = &H10
+    '
+    '   プロシージャでタイトルバーの表示位置を移動するための
+    '   データ宣言（変数の定義など）
+    '
+    Dim intHookProcHandle As Integer
+
+    '
+    '   プロシージャでタイトルバーの表示位置を移動するための
+    '   データ宣言（API関数の定義）
+    '
+    Public Declare Function GetWindowLong Lib "user32.dll" Alias "GetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Integer) As IntPtr
+    Public Declare Function GetCurrentThreadId Lib "kernel32.dll" () As Integer
+    Public Delegate Function tagCBTProc(ByVal nCode As Integer, ByVal wParam As IntPtr, ByVal lParam As Integer) As Integer
+    Public Declare Function SetWindowsHookEx Lib "user32.dll" Alias "SetWindowsHookExA" (ByVal idHook As Integer, ByVal lpfn As tagCBTProc, ByVal hMod As IntPtr, ByVal dwThreadId As Integer) As Integer
+    Public Declare Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As Integer) As Integer
+    Public Declare Function UnhookWindowsHookEx Lib "user32.dll" (ByVal hhk As Integer) As Integer
+
     Friend WithEvents Radio502 As System.Windows.Forms.RadioButton
     Friend WithEvents Radio501 As System.Windows.Forms.RadioButton
     Friend WithEvents TextBox507 As System.Windows.Forms.TextBox
@@ -318,6 +345,73 @@ Partial Public Class Form5
             TextBox20.Text = Format(KEISU(10), "###,##0.0000000000")
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Hook callback: on the first HCBT_ACTIVATE it moves the activating window and removes the
+    ''' hook, so only one window is ever moved.
+    ''' </summary>
+    Private Function CBTProc(ByVal nCode As Integer, ByVal wParam As System.IntPtr, ByVal lParam As Integer) As Integer
+        Console.WriteLine(Me.Left)
+        Console.WriteLine(Me.Top)
+        Console.WriteLine(Me.Height)
+
+        ' Places the box 210 px left of the form, at half its height. Example: Left 500, Top 100,
+        ' Height 480 gives (290, 340).
+        LINE19 = Me.Left - 210
+        LINE20 = Me.Top + Me.Height / 2
+
+        On Error Resume Next
+        If (nCode = HCBT_ACTIVATE) Then
+            ' Keeps the box's size and z-order and does not activate it; only the position
+            ' changes.
+            SetWindowPos(wParam, New System.IntPtr(0), LINE19, LINE20, 0, 0, SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
+            UnhookWindowsHookEx(intHookProcHandle)
+        End If
+        CBTProc = 0
+        On Error GoTo 0
+    End Function
+
+    ''' <summary>
+    ''' Prepares the drawing surface of PictureBox501: a white bitmap of the box's size.
+    ''' </summary>
+    Private Sub Graphics()
+        PictureBox501.Image = New Bitmap(PictureBox501.Width, PictureBox501.Height)
+        Call PictureBoxCls()
+    End Sub
+
+    ''' <summary>
+    ''' Redraws PictureBox501 from its bitmap.
+    ''' </summary>
+    Private Sub GraphicsRedraw1()
+        PictureBox501.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Clears PictureBox501 to white.
+    ''' </summary>
+    Private Sub PictureBoxCls()
+        Dim g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(PictureBox501.Image)
+        g.Clear(Color.White)
+        g.Dispose()
+        PictureBox501.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Clears every text box of the screen; all of them sit in GroupBox503.
+    ''' </summary>
+    Private Sub TextBoxCls()
+        For Each ctl As Control In GroupBox503.Controls
+            If TypeOf ctl Is TextBox Then ctl.Text = ""
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Clears the entry boxes after the user answers No to the confirmation, so the values are
+    ''' entered again.
+    ''' </summary>
+    Private Sub TextBoxCls1()
+        Call TextBoxCls()
     End Sub
 
 End Class

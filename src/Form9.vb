@@ -802,4 +802,15 @@ Partial Public Class Form9
 
     End Sub
 
+    ''' <summary>
+    ''' Clears the result boxes of both pages (TextBox901 to 922 and TextBox1 to 66).
+    ''' </summary>
+    Private Sub TextBoxCls()
+        For Each page As TabPage In TabControl901.TabPages
+            For Each ctl As Control In page.Controls
+                If TypeOf ctl Is TextBox Then ctl.Text = ""
+            Next
+        Next
+    End Sub
+
 End Class

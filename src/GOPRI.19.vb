@@ -95,7 +95,7 @@ Partial Public Class GOPRI
                 .DrawString(SF5, FONTAP, Brushes.Black, X5, Y5 + 0.08 * 100)
                 .DrawString(" 2g", FONTAP, Brushes.Black, X5 + LINE1 + 0 + LINE2 / 2, Y5 + 0.16 * 100, stringFormat01)
                 ' The bar runs 6 units past the measured width so it clears the superscript.
-                .DrawLine(Pens.Black, X5 + LINE1 + 0, Y5 + 0.16 * 100, X5 + LINE1 + 6 + LINE2, Y5 + 0.16 * 100)
+                .DrawLine(Pens.Black, X5 + LINE1 + 0, Y5 + 0.16F * 100, X5 + LINE1 + 6 + LINE2, Y5 + 0.16F * 100)
                 Y5 = Y5 + 0.48 * 100
                 ' Numeric fraction. Its left edge is "＝ f × " plus the widths of "12" and "1",
                 ' which act as spacing. The numerator is centred over the "2 × 9.8" denominator.
@@ -104,7 +104,7 @@ Partial Public Class GOPRI
                 ' Indenting by the width of "hf1" puts this "＝" under the "＝" of the line above.
                 .DrawString(PTEXT(7), FONTAP, Brushes.Black, X5 + LINE10, Y5 + 0.08 * 100)
                 .DrawString(PTEXT(11), FONTAP, Brushes.Black, X5 + LINE4 + LINE9 + LINE3 + LINE8 / 2, Y5 + 0.16 * 100, stringFormat01)
-                .DrawLine(Pens.Black, X5 + LINE4 + LINE9 + LINE3, Y5 + 0.16 * 100, X5 + LINE4 + LINE9 + LINE3 + 6 + LINE8, Y5 + 0.16 * 100)
+                .DrawLine(Pens.Black, X5 + LINE4 + LINE9 + LINE3, Y5 + 0.16F * 100, X5 + LINE4 + LINE9 + LINE3 + 6 + LINE8, Y5 + 0.16F * 100)
                 ' Worked value: f = 0.2 and V = 1.0 give 0.2 × 1.0² / (2 × 9.8) ≈ 0.0102 m.
                 .DrawString(PTEXT(12), FONTAP, Brushes.Black, X5 + LINE10, Y5 + 0.48 * 100)
                 Y5 = Y5 + 0.8 * 100
@@ -207,13 +207,13 @@ Partial Public Class GOPRI
                 .DrawString("2", FONTMP, Brushes.Black, X5 + LINE1 + 0 + LINE2 - 2, Y5 - 2, stringFormat03)
                 .DrawString(SF5, FONTAP, Brushes.Black, X5, Y5 + 0.08 * 100)
                 .DrawString(" 2g", FONTAP, Brushes.Black, X5 + LINE1 + 0 + LINE2 / 2, Y5 + 0.16 * 100, stringFormat01)
-                .DrawLine(Pens.Black, X5 + LINE1 + 0, Y5 + 0.16 * 100, X5 + LINE1 + 6 + LINE2, Y5 + 0.16 * 100)
+                .DrawLine(Pens.Black, X5 + LINE1 + 0, Y5 + 0.16F * 100, X5 + LINE1 + 6 + LINE2, Y5 + 0.16F * 100)
                 Y5 = Y5 + 0.48 * 100
                 .DrawString(PTEXT(9), FONTAP, Brushes.Black, X5 + LINE4 + LINE9 + LINE3 + LINE8 / 2, Y5, stringFormat01)
                 .DrawString("2", FONTMP, Brushes.Black, X5 + LINE4 + LINE9 + LINE3 + LINE8 - 6, Y5 - 2, stringFormat03)
                 .DrawString(PTEXT(7), FONTAP, Brushes.Black, X5 + LINE10, Y5 + 0.08 * 100)
                 .DrawString(PTEXT(11), FONTAP, Brushes.Black, X5 + LINE4 + LINE9 + LINE3 + LINE8 / 2, Y5 + 0.16 * 100, stringFormat01)
-                .DrawLine(Pens.Black, X5 + LINE4 + LINE9 + LINE3, Y5 + 0.16 * 100, X5 + LINE4 + LINE9 + LINE3 + 6 + LINE8, Y5 + 0.16 * 100)
+                .DrawLine(Pens.Black, X5 + LINE4 + LINE9 + LINE3, Y5 + 0.16F * 100, X5 + LINE4 + LINE9 + LINE3 + 6 + LINE8, Y5 + 0.16F * 100)
                 .DrawString(PTEXT(12), FONTAP, Brushes.Black, X5 + LINE10, Y5 + 0.48 * 100)
                 Y5 = Y5 + 0.8 * 100
                 X6 = 3.18 * 100

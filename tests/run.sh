@@ -1,0 +1,20 @@
+#!/usr/bin/env bash
+# Installs what is missing (Mono, Xvfb), builds the program and its tests, and runs every test.
+set -eu
+cd "$(dirname "$0")/.."
+if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null; then
+  apt-get update -qq
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb >/dev/null
+fi
+dotnet build tests/DEEPWELL7.Tests/DEEPWELL7.Tests.vbproj -nologo -v q
+out=tests/DEEPWELL7.Tests/bin/Debug/net48
+results=$(mktemp)
+status=0
+(cd "$out" && MONO_IOMAP=all xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
+  DEEPWELL7.Tests.dll -noshadow -xml "$results" "$@") || status=$?
+python3 - "$results" <<'PY'
+import sys, xml.etree.ElementTree as ET
+a = ET.parse(sys.argv[1]).getroot().find("assembly")
+print(f"{int(a.get('passed'))} passed, {int(a.get('failed')) + int(a.get('errors', 0))} failed, {int(a.get('skipped'))} skipped")
+PY
+exit $status
