@@ -7,7 +7,7 @@ Public Class Form20Tests
         {46, 0.2}, {13, 0}, {47, 0.1}, {48, 1.5}, {43, 12}, {30, 10}, {31, 0}, {32, 0.5},
         {33, 20}, {34, 30}, {36, 0.02}, {37, 0}, {51, 2}}
 
-    Private Shared Sub FillInputs(f As Form20)
+    Friend Shared Sub FillInputs(f As Form20)
         For Each item As KeyValuePair(Of Integer, Double) In Inputs
             Fill(f, "TextBox20" & item.Key.ToString("00"), item.Value.ToString())
         Next
