@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class Form9
 	Inherits System.Windows.Forms.Form
 
-    Private Sub TabPage901_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage901.Click
+    Private Sub TabPage901_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage901.Click, Label909.Click
 
         filenum = FreeFile() '空いているファイル番号を取得 
         ' The file is opened before asking, so both records are rewritten even when the user

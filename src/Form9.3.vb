@@ -262,7 +262,7 @@ Partial Public Class Form9
             ' gives 4), but an exact count goes to the even neighbour: 3.0 gives 4 while 4.0 stays
             ' 4.
             C(21) = Math.Round(C(16) + 0.5)
-            C(29) = C(20) * D(13)
+            C(26) = C(20) * D(13)
             H0 = C(2) - C(4)
         Else      '群井戸の計算の場合
             ''主群井戸間の影響圏の重複がない場合の算定
@@ -362,7 +362,7 @@ Partial Public Class Form9
             End If
 
             ' Both paths end with CQW in HTAN(2). The values that follow mirror the single-well
-            ' chain C(19) to C(29).
+            ' chain C(19) to C(26).
             HTAN(2) = CQW
             HTAN(3) = HTAN(2) * C(10)
             HTAN(4) = 2 * Math.PI * C(6) * C(5) * (Math.Sqrt(C(8) / 60) / 15) * 60
@@ -586,14 +586,15 @@ Partial Public Class Form9
                 TextBox22.Text = Format(WRS(20), "###,##0.000")
             End If
         End If
-        ' C(29) is computed only on the single-well path; on the group path it keeps its earlier
-        ' value and the area is in HTAN(10).
-        FilePut(filenum, C(29), 135)                                    '対象面積 F134(m2)
+        ' C(26) = nd × q (Qw) is computed only on the GUN = 1 path; otherwise it keeps its earlier
+        ' value and Qw is in HTAN(10).
+        FilePut(filenum, C(26), 132)                                    'Qw
         FilePut(filenum, FORU, 289)                                     '群井戸算定参考データ
         FilePut(filenum, GKAN, 296)                                     '群井戸算定参考データ
         FilePut(filenum, RAMDA1, 297)                                   '群井戸算定参考データ
         FilePut(filenum, RAMDA2, 298)                                   '群井戸算定参考データ
         FilePut(filenum, CQW, 315)                                      '単一井戸の場合・群井戸の場合共通の計算データ
+        FilePut(filenum, SYUSEI, 316)                                   '群井戸主井戸透水性の補正係数
         FilePut(filenum, KANNYU, 317)                                   '主群井戸間の距離
         FilePut(filenum, SYUSEI2, 318)                                  '群井戸の主井戸透水性及び干渉効果の補正係数の直積(群井戸の限度の計算)
         '閉鎖データとしてのＴ水量等の表示

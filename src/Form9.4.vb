@@ -1,7 +1,7 @@
 Partial Public Class Form9
     Inherits System.Windows.Forms.Form
 
-    Private Sub TabPage902_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage902.Click
+    Private Sub TabPage902_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage902.Click, Label918.Click
         ' When D(0) is 1, nothing is opened or saved.
         If D(0) = 1 Then Exit Sub
 

@@ -173,7 +173,7 @@ Partial Public Class Form9
                 Q11 = Math.Log(2.25 / (4 * U1))
                 IDOKAN2 = Q11
                 HTAN(8) = 0.0796 * HTAN(3) * Q11 / T(19)
-                HTAN(10) = HTAN(5) * D(3)
+                HTAN(10) = HTAN(5) * D(13)
                 ' * and / evaluate left to right, so U(2) multiplies the quotient rather than
                 ' dividing it.
                 T(17) = 4 * Math.PI * U(7) * T(18) / HTAN(3) * U(2)
@@ -227,7 +227,7 @@ Partial Public Class Form9
                 Q11 = Math.Log(2.25 / (4 * U1))
                 IDOKAN2 = Q11
                 HTAN(8) = 0.0796 * HTAN(3) * Q11 / T(19)
-                HTAN(10) = HTAN(5) * D(3)
+                HTAN(10) = HTAN(5) * D(13)
                 T(17) = 4 * Math.PI * U(7) * T(18) / HTAN(3) * U(2)
                 T(16) = Math.Exp(-T(17) - 0.5772)
                 HTAN(9) = (T(12) ^ 2) * U(8) / (4 * U(7) * T(18) * T(16))
@@ -564,9 +564,19 @@ Partial Public Class Form9
             FilePut(filenum, U(I), J)
             J = J + 1
         Next I
+        ' U(28)..U(32) are written to records 262..266.
+        J = 262
+        For I = 28 To 32
+            FilePut(filenum, U(I), J)
+            J = J + 1
+        Next I
+        FilePut(filenum, IDOKAN1, 274)
+        FilePut(filenum, IDOKAN2, 275)
         FilePut(filenum, IDOKAN3, 276)
         FilePut(filenum, IDOKAN4, 277)
         FilePut(filenum, CQW, 315)
+        FilePut(filenum, T(16), 382)
+        FilePut(filenum, T(17), 383)
         J = 1231
         For I = 0 To 9
             FilePut(filenum, HS(I), J)

@@ -803,6 +803,46 @@ Partial Public Class Form9
     End Sub
 
     ''' <summary>
+    ''' 計算処理: clears the result boxes, then runs the steady and/or unsteady calculation as D(0)
+    ''' selects, as Form12's Button1203 does.
+    ''' </summary>
+    Private Sub Button903_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button903.Click
+        TextBoxCls()
+        If D(0) = 1 Or D(0) = 3 Then TEIZYOU()
+        If D(0) = 2 Or D(0) = 3 Then HITEIZYOU()
+    End Sub
+
+    ''' <summary>
+    ''' ウエル設置数変更: the change of the selected page (TabPage901_Click or TabPage902_Click).
+    ''' </summary>
+    Private Sub Button904_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button904.Click
+        If TabControl901.SelectedIndex = 0 Then TabPage901_Click(sender, e) Else TabPage902_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' OK returns to the calculation menu, as Form13's OK does; DialogResult closes this form.
+    ''' </summary>
+    Private Sub Button901_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button901.Click
+        Dim F As New Form8
+        F.Show()
+    End Sub
+
+    ''' <summary>
+    ''' キャンセル: DialogResult closes the form; the calculations have saved their own results.
+    ''' </summary>
+    Private Sub Button902_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button902.Click
+
+    End Sub
+
+    ''' <summary>
+    ''' Form9_Load selects the page D(0) allows and disables the other; a D(0) = 3 project may still
+    ''' look at its steady page, so the choice is left to the user.
+    ''' </summary>
+    Private Sub TabControl901_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl901.SelectedIndexChanged
+
+    End Sub
+
+    ''' <summary>
     ''' Clears the result boxes of both pages (TextBox901 to 922 and TextBox1 to 66).
     ''' </summary>
     Private Sub TextBoxCls()
