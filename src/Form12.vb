@@ -86,17 +86,24 @@ Partial Public Class Form12
         ' D(16) is the number of water-level rows the display fills on both tabs. It comes from
         ' record 93, apart from the D(11) to D(15) block.
         FileGet(filenum, D(16), 93L)
+        ' The check points X(2,·)/Y(2,·) (records 94 to 117), which GraphicsCALC draws.
+        J = 94
+        For I = 0 To 11
+            FileGet(filenum, X(2, I), J)
+            FileGet(filenum, Y(2, I), J + 1)
+            J = J + 2
+        Next
         FileGet(filenum, D(21), 708L)
         FileGet(filenum, D(22), 709L)
 
         '試験の Index
         '動水位測定（データ入力）
         For I = 12 To 32
-            ' C(12) to C(32) come from records 118 to 138; C(33) sits apart at record 199.
+            ' C(12) to C(32) come from records 118 to 138; C(34) sits apart at record 199.
             J = I + 106
             FileGet(filenum, C(I), J)
         Next
-        FileGet(filenum, C(33), 199L)
+        FileGet(filenum, C(34), 199L)
 
         '試験の Index
         '動水位測定（水位測定結果）
@@ -290,7 +297,7 @@ Partial Public Class Form12
 
         '下段に試験概要
         If D(0) = 2 Or D(0) = 3 Then
-            TextBox1250.Text = Format$(U(38), "###,##0.000")  '試験時間
+            TextBox1250.Text = Format$(U(37), "###,##0.000")  '試験時間
             TextBox1251.Text = Format$(H(0, 0), "#0")               '試験の Index
             TextBox1252.Text = Format$(H(0, 1), "###,##0.000") '深度
             TextBox1253.Text = Format$(H(0, 2), "###,##0.000") '深度
@@ -430,6 +437,99 @@ Partial Public Class Form12
     ''' Computes the scale and draws the outline, wells and check points into PictureBox1201.
     ''' </summary>
     Private Sub GraphicsCALC()
+        ' The zoom multiplies the picture box's designer size (295 × 370); 自動 (Val 0) fits it.
+        Dim ZOOM As Double = Val(ComboBox6.Text) / 100
+        If ZOOM = 0 Then ZOOM = 1
+        PictureBox1201.Image = New Bitmap(CInt(295 * ZOOM), CInt(370 * ZOOM))
+        PictureBox1201.Size = PictureBox1201.Image.Size
+        PLANX = 20 : PLANY = PictureBox1201.Height - 20
+        PLANSIZEX = PictureBox1201.Width - 80 : PLANSIZEY = PictureBox1201.Height - 80
+
+        ' The scale as GOPRI's GraphicsCALC fits the outline X(0), Y(0), here with the wells X(1)
+        ' and the check points X(2) as well, since all three are drawn: the smaller scale wins.
+        XMAX = 0 : YMAX = 0
+        For I = 0 To D(5) - 1
+            If XMAX < X(0, I) Then XMAX = X(0, I)
+            If YMAX < Y(0, I) Then YMAX = Y(0, I)
+        Next
+        For I = 0 To D(13) - 1
+            If XMAX < X(1, I) Then XMAX = X(1, I)
+            If YMAX < Y(1, I) Then YMAX = Y(1, I)
+        Next
+        For I = 0 To D(16) - 1
+            If XMAX < X(2, I) Then XMAX = X(2, I)
+            If YMAX < Y(2, I) Then YMAX = Y(2, I)
+        Next
+        XSCALE = PLANSIZEX / XMAX
+        YSCALE = PLANSIZEY / YMAX
+        If XSCALE > YSCALE Then SSCALE = YSCALE Else SSCALE = XSCALE
+
+        ' The outline (closed back to its first vertex), the wells (○) and the check points (×),
+        ' plan Y pointing up, as GOPRI's PLAN, WELL and POINT draw them.
+        Dim G As Graphics = Graphics.FromImage(PictureBox1201.Image)
+        G.Clear(Color.White)
+        For I = 0 To D(5) - 1
+            I1 = (I + 1) Mod D(5)
+            G.DrawLine(Pens.Black, CSng(PLANX + X(0, I) * SSCALE), CSng(PLANY - Y(0, I) * SSCALE), CSng(PLANX + X(0, I1) * SSCALE), CSng(PLANY - Y(0, I1) * SSCALE))
+        Next
+        For I = 0 To D(13) - 1
+            X1 = PLANX + X(1, I) * SSCALE : Y1 = PLANY - Y(1, I) * SSCALE
+            G.DrawEllipse(Pens.Black, X1 - 4, Y1 - 4, 8, 8)
+            G.DrawString("No." & (I + 1), Font, Brushes.Black, X1 + 4, Y1 - 14)
+        Next
+        For I = 0 To D(16) - 1
+            X1 = PLANX + X(2, I) * SSCALE : Y1 = PLANY - Y(2, I) * SSCALE
+            G.DrawLine(Pens.Red, X1 - 4, Y1 - 4, X1 + 4, Y1 + 4)
+            G.DrawLine(Pens.Red, X1 - 4, Y1 + 4, X1 + 4, Y1 - 4)
+            G.DrawString(CStr(I + 1), Font, Brushes.Red, X1 + 4, Y1)
+        Next
+        G.Dispose()
+        PictureBox1201.Refresh()
+    End Sub
+#End Region
+
+#Region "ボタン・ズーム"
+    ''' <summary>
+    ''' OK returns to the calculation menu, as Form13's OK does; DialogResult closes this form.
+    ''' The calculations have saved their own results.
+    ''' </summary>
+    Private Sub Button1201_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1201.Click
+        Dim F As New Form8
+        F.Show()
+    End Sub
+
+    ''' <summary>
+    ''' キャンセル: DialogResult closes the form.
+    ''' </summary>
+    Private Sub Button1202_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1202.Click
+
+    End Sub
+
+    ''' <summary>
+    ''' A zoom choice redraws the plan at that zoom.
+    ''' </summary>
+    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
+        GraphicsCALC()
+    End Sub
+
+    Private Sub ComboBox6_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox6.Enter
+
+    End Sub
+
+    ''' <summary>
+    ''' GraphicsCALC draws into PictureBox1201.Image, which repaints itself, so the paints and the
+    ''' page change have nothing to do; Form12_Load chooses the page D(0) allows.
+    ''' </summary>
+    Private Sub Form12_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+
+    End Sub
+
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+
+    End Sub
+
+    Private Sub TabControl11201_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl11201.SelectedIndexChanged
+
     End Sub
 #End Region
 
