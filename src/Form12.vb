@@ -460,9 +460,14 @@ Partial Public Class Form12
             If XMAX < X(2, I) Then XMAX = X(2, I)
             If YMAX < Y(2, I) Then YMAX = Y(2, I)
         Next
-        XSCALE = PLANSIZEX / XMAX
-        YSCALE = PLANSIZEY / YMAX
-        If XSCALE > YSCALE Then SSCALE = YSCALE Else SSCALE = XSCALE
+        ' With nothing to fit (the designer's first zoom text draws before any project is loaded)
+        ' the scale stays 1, as GOPRI's starts.
+        SSCALE = 1
+        If XMAX > 0 And YMAX > 0 Then
+            XSCALE = PLANSIZEX / XMAX
+            YSCALE = PLANSIZEY / YMAX
+            If XSCALE > YSCALE Then SSCALE = YSCALE Else SSCALE = XSCALE
+        End If
 
         ' The outline (closed back to its first vertex), the wells (○) and the check points (×),
         ' plan Y pointing up, as GOPRI's PLAN, WELL and POINT draw them.

@@ -74,5 +74,13 @@ Public Class Form12Tests
                                  Assert.Equal(New Size(295, 370), bmp.Size)
                                  Assert.Equal(Color.Black.ToArgb(), bmp.GetPixel(100, 350).ToArgb())
                              End Sub)
+        ' A well at (0,0) and nothing else: nothing to fit, drawn at scale 1.
+        NewProject()
+        Put(66, 1.0)
+        WithForm(New Form12, Sub(f)
+                                 Dim f12 = CType(f, Form12)
+                                 f12.ComboBox6.SelectedIndex = 2
+                                 Assert.Equal(New Size(1180, 1480), f12.PictureBox1201.Image.Size)
+                             End Sub)
     End Sub
 End Class
