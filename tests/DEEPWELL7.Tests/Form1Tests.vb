@@ -1,0 +1,118 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>The main window's own jobs, run behind the licence check on a Form1 that is not shown.</summary>
+Public Class Form1Tests
+    ''' <summary>
+    ''' Answers the next file dialog (a Mono form that holds its FileDialog in "owner") with the
+    ''' given path, pressing its 開く/保存 button.
+    ''' </summary>
+    Private Shared Sub AnswerFile(path As String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    Dim owner = box.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    If owner Is Nothing OrElse Not TypeOf owner.GetValue(box) Is FileDialog Then Continue For
+                    t.Stop()
+                    Dim dialog = owner.GetValue(box)
+                    Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+                    CType(field("fileNameComboBox"), ComboBox).Text = path
+                    CType(field("openSaveButton"), Button).PerformClick()
+                Next
+            End Sub
+        t.Start()
+    End Sub
+
+    Private Shared Function RecOf(file As String, record As Integer) As Double
+        Dim value As Double
+        Dim f As Integer = FreeFile()
+        FileOpen(f, file, OpenMode.Random)
+        FileGet(f, value, record)
+        FileClose(f)
+        Return value
+    End Function
+
+    <Fact>
+    Public Sub NewWritesAProjectThatOpenReadsBack()
+        NewProject()
+        Dim project = Path.Combine(APPATH, "WELL.RND")
+        Dim main As New Form1
+        NEWF = 999
+        AnswerFile(project)
+        Run(main, "MenuItem2_Click", Nothing, EventArgs.Empty)
+        Assert.True(File.Exists(project))
+        Assert.Equal(999999, NEWF)
+        Assert.Equal(999, NEW2)
+
+        ' Two values entered in between: D(0) (record 3) and C(0) (record 38).
+        Dim f As Integer = FreeFile()
+        FileOpen(f, project, OpenMode.Random)
+        FilePut(f, 2.0#, 3)
+        FilePut(f, 12.5#, 38)
+        FileClose(f)
+        D(0) = 0 : C(0) = 0
+
+        AnswerFile(project)
+        Run(main, "MenuItem4_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(2.0#, D(0))
+        Assert.Equal(12.5#, C(0))
+        Assert.Equal("DEEPWELL", RecS(1))
+        Assert.Equal(12.5#, RecD(38))
+        Assert.Equal(9999, NEW2)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAndSaveAsWriteTheProject()
+        NewProject()
+        filename = Path.Combine(APPATH, "OLD.RND")
+        Put(3, 1.0#, 38, 7.25#)
+        Dim main As New Form1
+        Answer("OK")
+        Run(main, "MenuItem6_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(7.25#, RecOf(filename, 38))
+
+        Dim other = Path.Combine(APPATH, "NEW.RND")
+        Put(38, 3.5#)
+        AnswerFile(other)
+        Run(main, "MenuItem7_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(other, filename)
+        Assert.Equal(3.5#, RecOf(other, 38))
+        Assert.Equal(1.0#, RecOf(other, 3))
+    End Sub
+
+    <Fact>
+    Public Sub ButtonsRefuseWithoutProjectOrBasicData()
+        NewProject()
+        Dim main As New Form1
+        NEWF = 999
+        Answer("OK")
+        Run(main, "Button101_Click", Nothing, EventArgs.Empty)
+        NEWF = 999999
+        Answer("OK")
+        Run(main, "Button105_Click", Nothing, EventArgs.Empty)
+        Assert.Equal({"保存ファイルの作成・指定が未入力です", "基本データが未入力です"}, Messages)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(form) TypeOf form Is Form2 OrElse TypeOf form Is Form6)
+    End Sub
+
+    <Fact>
+    Public Sub TrialNoticeShowsUserAndEndAndSetsMFO9WhenClosed()
+        NewProject()
+        UserID = "DW-1234"
+        EndDate = New Date(2026, 1, 31)
+        DAYSFor = "5"
+        MFO9 = False
+        Dim notice As New Form16
+        WithForm(notice, Sub(form)
+                             Assert.Contains("DW-1234", notice.Label1601.Text)
+                             Assert.Contains("2026/01/31", notice.Label1602.Text)
+                             Assert.Contains("5", notice.Label1603.Text)
+                             Assert.False(MFO9)
+                             notice.Button1601.PerformClick()
+                         End Sub)
+        Assert.True(MFO9)
+        Assert.Equal("DW-1234", UserID)
+        Assert.Equal("5", DAYSFor)
+    End Sub
+End Class
