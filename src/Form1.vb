@@ -1518,9 +1518,14 @@ Public Class Form1
     End Sub
 
     Private Sub MenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem16.Click
-        HELPPATH = Application.StartupPath & "\DEEPWELL7HELP.PDF"
-        ' Opens the PDF through its shell file association.
-        System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo() With {.FileName = HELPPATH, .UseShellExecute = True})
+        HELPPATH = IO.Path.Combine(Application.StartupPath, "DEEPWELL7HELP.PDF")
+        ' Opens the PDF through its shell file association. Mono's shell start cannot open a
+        ' document, so there the desktop's opener (xdg-open) is started with it.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", """" & HELPPATH & """")
+        Else
+            System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo() With {.FileName = HELPPATH, .UseShellExecute = True})
+        End If
     End Sub
 
     Private Sub Process1_Exited(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Process1.Exited

@@ -116,3 +116,49 @@ Public Class Form1Tests
         Assert.Equal("5", DAYSFor)
     End Sub
 End Class
+
+''' <summary>ヘルプ and バージョン情報.</summary>
+Public Class Form1HelpTests
+    <Fact>
+    Public Sub HelpOpensThePdfBesideTheProgram()
+        NewProject()
+        ' A stand-in for the desktop's opener that records the file it is given.
+        Dim opened = Path.Combine(APPATH, "opened.txt")
+        File.WriteAllText(Path.Combine(APPATH, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opened & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & Path.Combine(APPATH, "xdg-open")).WaitForExit()
+        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", APPATH & ":" & oldPath)
+        Try
+            Run(New Form1, "MenuItem16_Click", Nothing, EventArgs.Empty)
+            For i As Integer = 1 To 50
+                If File.Exists(opened) AndAlso File.ReadAllText(opened) <> "" Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+        Assert.Equal(Path.Combine(Application.StartupPath, "DEEPWELL7HELP.PDF"), File.ReadAllText(opened).Trim())
+        Assert.StartsWith("%PDF-", File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(Form1).Assembly.Location), "DEEPWELL7HELP.PDF")))
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsNameAndVersionAndSetsMFO8()
+        NewProject()
+        MFO8 = False
+        Dim t As New Timer With {.Interval = 50}
+        Dim shown As String = ""
+        AddHandler t.Tick,
+            Sub()
+                For Each about In Application.OpenForms.OfType(Of Form17)().ToList()
+                    t.Stop()
+                    shown = about.Label1701.Text & " " & about.Label1702.Text
+                    about.Button1701.PerformClick()
+                Next
+            End Sub
+        t.Start()
+        Run(New Form1, "MenuItem17_Click", Nothing, EventArgs.Empty)
+        Assert.Contains("ディープウエル工法", shown)
+        Assert.Contains("Version 1.0", shown)
+        Assert.True(MFO8)
+    End Sub
+End Class
