@@ -371,6 +371,7 @@ Partial Public Class Form9
             ' Same rounding as C(21): 2.1 becomes 3, an exact 5.0 becomes 6 and 6.0 stays 6.
             HTAN(7) = Math.Round(HTAN(6) + 0.5)
             HTAN(10) = HTAN(5) * D(13)
+            C(26) = HTAN(10)
         End If
 
         '群井戸を構成する個々の井戸が条件を満足している場合に群井戸井戸設置数を減ずる処理
@@ -586,8 +587,7 @@ Partial Public Class Form9
                 TextBox22.Text = Format(WRS(20), "###,##0.000")
             End If
         End If
-        ' C(26) = nd × q (Qw) is computed only on the GUN = 1 path; otherwise it keeps its earlier
-        ' value and Qw is in HTAN(10).
+        ' C(26) = nd × q (Qw) on both paths; on the second one it is HTAN(10).
         FilePut(filenum, C(26), 132)                                    'Qw
         FilePut(filenum, FORU, 289)                                     '群井戸算定参考データ
         FilePut(filenum, GKAN, 296)                                     '群井戸算定参考データ
