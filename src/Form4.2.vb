@@ -212,6 +212,20 @@ Partial Public Class Form4
                 Exit Sub
             End If
         End If
+        ' Every filled row is converted below, so its text is checked here first, with the messages
+        ' of the row checks further down; converting text that is not a number would throw.
+        For I2 = 2 To 10
+            If Controls.Find("TextBox" & (2 * I2 - 1), True)(0).Text <> "" Then
+                If Not IsNumeric(Controls.Find("TextBox" & (2 * I2 - 1), True)(0).Text) Then
+                    MsgBox("第" & I2 & "層の層厚は数値を入力してください", MsgBoxStyle.OkOnly, "層厚の数値入力ミス")
+                    Exit Sub
+                End If
+                If Not IsNumeric(Controls.Find("TextBox" & (2 * I2), True)(0).Text) Then
+                    MsgBox("第" & I2 & "層の透水係数は数値を入力してください", MsgBoxStyle.OkOnly, "透水係数数値入力ミス")
+                    Exit Sub
+                End If
+            End If
+        Next I2
         If TextBox3.Text = "" Then
             DT(1, 0) = 0
             KEISU(2) = 0
@@ -706,6 +720,11 @@ Partial Public Class Form4
         Next I
         FileClose(filenum)
         NEW4 = 9999
+        Me.Close()
+    End Sub
+
+    ' キャンセル: closes the screen without writing.
+    Private Sub Button402_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button402.Click
         Me.Close()
     End Sub
 

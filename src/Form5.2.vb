@@ -196,6 +196,20 @@ Partial Public Class Form5
                 Exit Sub
             End If
         End If
+        ' Every filled row is converted below, so its text is checked here first, with the messages
+        ' of the row checks further down; converting text that is not a number would throw.
+        For I2 = 2 To 10
+            If Controls.Find("TextBox" & (2 * I2 - 1), True)(0).Text <> "" Then
+                If Not IsNumeric(Controls.Find("TextBox" & (2 * I2 - 1), True)(0).Text) Then
+                    MsgBox("第" & I2 & "層の層厚は数値を入力してください", , "層厚の数値入力ミス")
+                    Exit Sub
+                End If
+                If Not IsNumeric(Controls.Find("TextBox" & (2 * I2), True)(0).Text) Then
+                    MsgBox("第" & I2 & "層の透水係数は数値を入力してください", , "透水係数数値入力ミス")
+                    Exit Sub
+                End If
+            End If
+        Next I2
         ' An empty thickness box marks the layer as absent, and its permeability box is then
         ' ignored.
         If TextBox3.Text = "" Then
@@ -737,6 +751,11 @@ Partial Public Class Form5
         Next I
         FileClose(filenum)
         NEW5 = 9999
+        Me.Close()
+    End Sub
+
+    ' キャンセル: closes the screen without writing.
+    Private Sub Button502_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button502.Click
         Me.Close()
     End Sub
 End Class

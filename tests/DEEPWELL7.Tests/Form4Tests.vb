@@ -1,0 +1,66 @@
+''' <summary>Form4 地下水状態・定常状態: the steady-state conditions and the layer table.</summary>
+Public Class Form4Tests
+    ''' <summary>Basic data as Form2 writes it: steady, unconfined (TEKIYOU 3), k in m/min, no wall.</summary>
+    Private Sub BasicData()
+        NewProject()
+        Put(3, 1.0, 5, 1.0, 38, 2.0, 80, 0.0, 81, 0.0, 299, 3.0, 300, 2.0, 301, 1.0, 302, 1.0, 303, 1.0, 319, 2)
+        D(0) = 1 : D(2) = 1
+        NEW2 = 9999
+    End Sub
+
+    ''' <summary>The entries of two layers, 5 m at 0.001 and 10 m at 0.002, below a level 2 m deep.</summary>
+    Private Sub FillTwoLayers(f As Form4)
+        Fill(f, "TextBox401", "2", "TextBox404", "4", "TextBox405", "0.3", "TextBox406", "8",
+             "TextBox407", "0.8", "TextBox409", "0.1", "TextBox410", "1.2",
+             "TextBox1", "5", "TextBox2", "0.001", "TextBox3", "10", "TextBox4", "0.002")
+    End Sub
+
+    <Fact>
+    Public Sub OkWritesAveragePermeabilityAndRadius()
+        BasicData()
+        WithForm(New Form4, Sub(f)
+                                FillTwoLayers(CType(f, Form4))
+                                Answer("Yes")
+                                CType(f, Form4).Button401.PerformClick()
+                            End Sub)
+        ' Below the level: 3 m of layer 1 and 10 m of layer 2, over the aquifer's 13 m.
+        Dim k As Double = (0.001 * 3 + 0.002 * 10) / 13
+        Assert.Contains("透水係数の平均値はOKですか", Messages)
+        Assert.Equal(13.0, RecD(41), 9)
+        Assert.Equal(k, RecD(314), 12)
+        Assert.Equal(3000 * 4 * Math.Sqrt(k / 60), RecD(49), 9)
+        Assert.Equal(3000 * 4 * Math.Sqrt(k / 60), RecD(323), 9)
+        Assert.Equal(9999, NEW4)
+    End Sub
+
+    <Fact>
+    Public Sub NoClearsTheEntriesAndCancelClosesWritingNothing()
+        BasicData()
+        WithForm(New Form4, Sub(f)
+                                Dim f4 = CType(f, Form4)
+                                FillTwoLayers(f4)
+                                Answer("No")
+                                f4.Button401.PerformClick()
+                                Assert.Equal("", f4.TextBox401.Text)
+                                Assert.Equal("", f4.TextBox3.Text)
+                                f4.Button402.PerformClick()
+                                Assert.True(f4.IsDisposed)
+                            End Sub)
+        Assert.Equal(0.0, RecD(314))
+        Assert.Equal(0.0, RecD(1201))
+        Assert.Equal(999, NEW4)
+    End Sub
+
+    <Fact>
+    Public Sub NonNumericLayerShowsItsMessageAndWritesNothing()
+        BasicData()
+        WithForm(New Form4, Sub(f)
+                                FillTwoLayers(CType(f, Form4))
+                                f.Controls.Find("TextBox4", True)(0).Text = "0.00x"
+                                Answer("OK")
+                                CType(f, Form4).Button401.PerformClick()
+                            End Sub)
+        Assert.Equal({"第2層の透水係数は数値を入力してください"}, Messages)
+        Assert.Equal(0.0, RecD(1201))
+    End Sub
+End Class
