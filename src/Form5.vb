@@ -149,6 +149,13 @@ Partial Public Class Form5
         FileGet(filenum, T(19), 399)
         FileGet(filenum, U(39), 707)
         Me.Text = "地下水状態・非定常状態 （" & FilenameDir & "）"
+        ' KEISU(1) to KEISU(11), the entered permeabilities shown in the layer table, are records
+        ' 304 to 314, as Form4 reads them.
+        J = 304
+        For I = 1 To 11
+            FileGet(filenum, KEISU(I), J)
+            J = J + 1
+        Next I
 
 
         ' DT is read row by row, two records per row: DT(I, I1) is at 1201 + 2*I + I1, so DT(3, 1)
@@ -195,7 +202,6 @@ Partial Public Class Form5
             Radio502.Checked = True
             TextBox512.ReadOnly = True
             SANTEIF4 = SANTEI
-            ' KEISU(1) is not read in this routine, so D4 takes whatever the shared array holds.
             D4 = KEISU(1)
         End If
 

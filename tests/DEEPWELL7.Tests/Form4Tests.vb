@@ -63,4 +63,19 @@ Public Class Form4Tests
         Assert.Equal({"第2層の透水係数は数値を入力してください"}, Messages)
         Assert.Equal(0.0, RecD(1201))
     End Sub
+
+    <Fact>
+    Public Sub LoadShowsTheSavedLayerTable()
+        BasicData()
+        Put(1201, 5.0, 1202, 0.001, 1203, 10.0, 1204, 0.002, 304, 0.001, 305, 0.002)
+        ' A project opened in a new session: the layer globals hold nothing yet.
+        Array.Clear(KEISU, 0, KEISU.Length) : Array.Clear(DT, 0, DT.Length)
+        NEWF = 99999
+        WithForm(New Form4, Sub(f)
+                                Dim f4 = CType(f, Form4)
+                                Assert.True(f4.Radio402.Checked)
+                                Assert.Equal({"5.000", "0.0010000000", "10.000", "0.0020000000"},
+                                             {f4.TextBox1.Text, f4.TextBox2.Text, f4.TextBox3.Text, f4.TextBox4.Text})
+                            End Sub)
+    End Sub
 End Class

@@ -1,0 +1,89 @@
+''' <summary>Form5 地下水状態・非定常状態: the unsteady conditions and the layer table.</summary>
+Public Class Form5Tests
+    ''' <summary>
+    ''' Basic data as Form2 writes it (unsteady, unconfined, TEKIYOU 12, k in m/min, no wall),
+    ''' and the virtual-well radius r = 20 m as Form3 writes it.
+    ''' </summary>
+    Private Sub BasicData()
+        NewProject()
+        Put(3, 2.0, 5, 1.0, 13, 20.0, 38, 2.0, 80, 0.0, 81, 0.0, 299, 12.0, 300, 2.0, 301, 1.0,
+            302, 1.0, 303, 1.0, 319, 2, 707, 2.0)
+        D(0) = 2 : D(2) = 1
+        NEW2 = 9999
+    End Sub
+
+    ''' <summary>Two layers, 5 m at 0.001 and 10 m at 0.002, below a level 2 m deep; 1440 min of pumping.</summary>
+    Private Sub FillTwoLayers(f As Form5)
+        f.Radio502.Checked = True
+        Fill(f, "TextBox501", "2", "TextBox503", "4", "TextBox504", "0.3", "TextBox505", "5",
+             "TextBox506", "8", "TextBox507", "0.8", "TextBox509", "0.1", "TextBox510", "1440",
+             "TextBox511", "1.2", "TextBox1", "5", "TextBox2", "0.001", "TextBox3", "10", "TextBox4", "0.002")
+    End Sub
+
+    <Fact>
+    Public Sub OkWritesAveragePermeabilityAndRadius()
+        BasicData()
+        WithForm(New Form5, Sub(f)
+                                FillTwoLayers(CType(f, Form5))
+                                Answer("Yes")
+                                CType(f, Form5).Button501.PerformClick()
+                            End Sub)
+        ' Below the level: 3 m of layer 1 and 10 m of layer 2, over the aquifer's 13 m.
+        Dim k As Double = (0.001 * 3 + 0.002 * 10) / 13
+        Dim t As Double = 13 * k
+        Dim q As Double = t * 4 / (0.0796 * Math.Log(2.25 / (4 * (20 ^ 2 * 0.1) / (4 * t * 1440))))
+        Dim u As Double = Math.Exp(-t * 0.001 / (0.0796 * q) - 0.5772)
+        Assert.Contains("透水係数の平均値はOKですか", Messages)
+        Assert.Equal(13.0, RecD(398), 9)
+        Assert.Equal(k, RecD(57), 12)
+        Assert.Equal(k, RecD(314), 12)
+        Assert.Equal(Math.Sqrt(4 * t * 1440 * u / 0.1), RecD(61), 9)
+        Assert.Equal(9999, NEW5)
+    End Sub
+
+    <Fact>
+    Public Sub NoClearsTheEntriesAndCancelClosesWritingNothing()
+        BasicData()
+        WithForm(New Form5, Sub(f)
+                                Dim f5 = CType(f, Form5)
+                                FillTwoLayers(f5)
+                                Answer("No")
+                                f5.Button501.PerformClick()
+                                Assert.Equal("", f5.TextBox501.Text)
+                                Assert.Equal("", f5.TextBox3.Text)
+                                f5.Button502.PerformClick()
+                                Assert.True(f5.IsDisposed)
+                            End Sub)
+        Assert.Equal(0.0, RecD(57))
+        Assert.Equal(0.0, RecD(1201))
+        Assert.Equal(999, NEW5)
+    End Sub
+
+    <Fact>
+    Public Sub NonNumericLayerShowsItsMessageAndWritesNothing()
+        BasicData()
+        WithForm(New Form5, Sub(f)
+                                FillTwoLayers(CType(f, Form5))
+                                f.Controls.Find("TextBox3", True)(0).Text = "1O"
+                                Answer("OK")
+                                CType(f, Form5).Button501.PerformClick()
+                            End Sub)
+        Assert.Equal({"第2層の層厚は数値を入力してください"}, Messages)
+        Assert.Equal(0.0, RecD(1201))
+    End Sub
+
+    <Fact>
+    Public Sub LoadShowsTheSavedLayerTable()
+        BasicData()
+        Put(1201, 5.0, 1202, 0.001, 1203, 10.0, 1204, 0.002, 304, 0.001, 305, 0.002)
+        ' A project opened in a new session: the layer globals hold nothing yet.
+        Array.Clear(KEISU, 0, KEISU.Length) : Array.Clear(DT, 0, DT.Length)
+        NEWF = 99999
+        WithForm(New Form5, Sub(f)
+                                Dim f5 = CType(f, Form5)
+                                Assert.True(f5.Radio502.Checked)
+                                Assert.Equal({"5.000", "0.0010000000", "10.000", "0.0020000000"},
+                                             {f5.TextBox1.Text, f5.TextBox2.Text, f5.TextBox3.Text, f5.TextBox4.Text})
+                            End Sub)
+    End Sub
+End Class
