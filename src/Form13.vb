@@ -188,6 +188,9 @@ Public Class Form13
                 If PONP = "口径  550㎜　37.00m3/min" Then D(17) = 37
                 If PONP = "口径  600㎜　45.00m3/min" Then D(17) = 45
                 If PONP = "口径  700㎜　60.00m3/min" Then D(17) = 60
+                If PONP = "口径  800㎜　85.00m3/min" Then D(17) = 85
+                If PONP = "口径  900㎜　95.00m3/min" Then D(17) = 95
+                If PONP = "口径 1000㎜ 130.00m3/min" Then D(17) = 130
             End If
 
             TextBox1303.Text = PONP
