@@ -120,6 +120,8 @@ Partial Public Class Form4
             KEISU(12) = 0
             KEISU(13) = 0
         End If
+        ' Msg is shared by every screen: an OK answered elsewhere (1) must not end this click below.
+        Msg = 10
         ' These checks only warn and do not exit, so several problems can be reported in one
         ' click.
         If C(1) < 0 Then

@@ -104,6 +104,8 @@ Partial Public Class Form5
             KEISU(12) = 0
             KEISU(13) = 0
         End If
+        ' Msg is shared by every screen: an OK answered elsewhere (1) must not end this click below.
+        Msg = 10
         ' These warnings do not stop the handler by themselves. The Msg = 1 check after them stops
         ' it once the warnings have been shown.
         If U(0) < 0 Then

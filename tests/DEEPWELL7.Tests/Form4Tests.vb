@@ -18,6 +18,8 @@ Public Class Form4Tests
     <Fact>
     Public Sub OkWritesAveragePermeabilityAndRadius()
         BasicData()
+        ' The main window's "基本データが未入力です" box, answered earlier in the session, left Msg = OK.
+        Msg = MsgBoxResult.Ok
         WithForm(New Form4, Sub(f)
                                 FillTwoLayers(CType(f, Form4))
                                 Answer("Yes")

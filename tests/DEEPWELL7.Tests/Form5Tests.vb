@@ -23,6 +23,8 @@ Public Class Form5Tests
     <Fact>
     Public Sub OkWritesAveragePermeabilityAndRadius()
         BasicData()
+        ' The main window's "基本データが未入力です" box, answered earlier in the session, left Msg = OK.
+        Msg = MsgBoxResult.Ok
         WithForm(New Form5, Sub(f)
                                 FillTwoLayers(CType(f, Form5))
                                 Answer("Yes")
