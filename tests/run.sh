@@ -10,7 +10,7 @@ dotnet build tests/DEEPWELL7.Tests/DEEPWELL7.Tests.vbproj -nologo -v q
 out=tests/DEEPWELL7.Tests/bin/Debug/net48
 results=$(mktemp)
 status=0
-(cd "$out" && MONO_IOMAP=all xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
+(cd "$out" && LANG=ja_JP.UTF-8 MONO_IOMAP=all xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
   DEEPWELL7.Tests.dll -noshadow -xml "$results" "$@") || status=$?
 python3 - "$results" <<'PY'
 import sys, xml.etree.ElementTree as ET
