@@ -639,6 +639,8 @@ Partial Public Class GOPRI
             PrintPreviewControl1.Visible = True
             PrintPreviewControl1.Columns = 1
             NumericUpDown1.Value = 1
+            BPNON = 1
+            Timer1.Enabled = True
 
 
             '============非表示======================

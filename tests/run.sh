@@ -6,6 +6,13 @@ if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null; then
   apt-get update -qq
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb >/dev/null
 fi
+# Mono previews and prints only through a printer: Debian's CUPS with its PDF printer as the default.
+if ! command -v cupsd >/dev/null || [ ! -e /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd ]; then
+  apt-get update -qq
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq cups printer-driver-cups-pdf >/dev/null
+fi
+lpstat -r >/dev/null 2>&1 || { cupsd; sleep 2; }
+lpstat -d 2>/dev/null | grep -q PDF || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null; lpadmin -d PDF; }
 dotnet build tests/DEEPWELL7.Tests/DEEPWELL7.Tests.vbproj -nologo -v q
 out=tests/DEEPWELL7.Tests/bin/Debug/net48
 results=$(mktemp)
