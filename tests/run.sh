@@ -11,7 +11,7 @@ if ! command -v cupsd >/dev/null || [ ! -e /usr/share/ppd/cups-pdf/CUPS-PDF_opt.
   apt-get update -qq
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq cups printer-driver-cups-pdf >/dev/null
 fi
-lpstat -r >/dev/null 2>&1 || { cupsd; sleep 2; }
+lpstat -r 2>/dev/null | grep -qx "scheduler is running" || { cupsd; sleep 2; }
 lpstat -d 2>/dev/null | grep -q PDF || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null; lpadmin -d PDF; }
 dotnet build tests/DEEPWELL7.Tests/DEEPWELL7.Tests.vbproj -nologo -v q
 out=tests/DEEPWELL7.Tests/bin/Debug/net48

@@ -92,6 +92,20 @@ Public Class GopriTests
     End Sub
 
     <Fact>
+    Public Sub PrintingThePreviewedPagePrintsThatDocumentOnly()
+        WriteProject(True)
+        WithForm(New GOPRI, Sub(f)
+                                Dim g = CType(f, GOPRI)
+                                g.ListBox1.SelectedIndex = g.ListBox1.Items.IndexOf("26:§3.揚水ポンプ")
+                                Dim preview As New PreviewPrintController()
+                                g.PrintDocument18.PrintController = preview
+                                g.Button4.PerformClick()
+                                Assert.Single(preview.GetPreviewPageInfo())
+                                Assert.Empty(Messages)
+                            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheFrameIsDrawnOnlyWithFrameLines()
         WriteProject(True)
         WithForm(New GOPRI, Sub(f)
@@ -105,6 +119,18 @@ Public Class GopriTests
                                 Answer("Yes")
                                 g.Button6.PerformClick()
                                 Assert.True(Ink(Render(g.PrintDocument1), 79, 500, 81, 510))
+                            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheDateIsStampedAboveTheFrameWhenChosen()
+        WriteProject(True)
+        WithForm(New GOPRI, Sub(f)
+                                Dim g = CType(f, GOPRI)
+                                Assert.False(Ink(Render(g.PrintDocument1), 560, 40, 745, 78))
+                                g.CheckBoxA.Checked = True
+                                g.ButtonA.PerformClick()
+                                Assert.True(Ink(Render(g.PrintDocument1), 560, 40, 745, 78))
                             End Sub)
     End Sub
 
