@@ -15,10 +15,16 @@ lpstat -r 2>/dev/null | grep -qx "scheduler is running" || { cupsd; sleep 2; }
 lpstat -d 2>/dev/null | grep -q PDF || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null; lpadmin -d PDF; }
 dotnet build tests/DEEPWELL7.Tests/DEEPWELL7.Tests.vbproj -nologo -v q
 out=tests/DEEPWELL7.Tests/bin/Debug/net48
-results=$(mktemp)
-status=0
-(cd "$out" && LANG=ja_JP.UTF-8 MONO_IOMAP=all xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
-  DEEPWELL7.Tests.dll -noshadow -xml "$results" "$@") || status=$?
+results=$(mktemp -u)
+run() {
+  rm -f "$results"; status=0
+  (cd "$out" && LANG=ja_JP.UTF-8 MONO_IOMAP=all timeout 1200 xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
+    DEEPWELL7.Tests.dll -noshadow -xml "$results" "$@") || status=$?
+}
+run "$@"
+# libgdiplus can abort in its font finalizer (a native double free) before any result is written:
+# the run is then repeated once.
+[ -s "$results" ] || { echo "the test runner died without results; running again"; run "$@"; }
 python3 - "$results" <<'PY'
 import sys, xml.etree.ElementTree as ET
 a = ET.parse(sys.argv[1]).getroot().find("assembly")
