@@ -711,7 +711,7 @@ Partial Class Form3
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(596, 464)
+        Me.ClientSize = New System.Drawing.Size(608, 464)
         Me.Controls.Add(Me.GroupBox301)
         Me.Controls.Add(Me.GroupBox302)
         Me.Controls.Add(Me.Button301)
