@@ -129,9 +129,9 @@ Partial Public Class Form12
                     F(I, 3) = A
                 Else
                     ' If the bracketed term exceeds C(2) squared, the square root of a negative
-                    ' number gives NaN. SYUSEI multiplies only the square-root term here, not the
-                    ' whole difference.
-                    A = C(2) - Math.Sqrt((C(2) ^ 2) - (((C(29) / ((Math.PI) * C(8))) * (Math.Log(MIKAKER) - ((C(22)) ^ -1) * Math.Log(L22))))) * SYUSEI
+                    ' number gives NaN. SYUSEI multiplies the log term under the root, as Form9
+                    ' divides Qw by it, so the planned point gets the planned drawdown.
+                    A = C(2) - Math.Sqrt((C(2) ^ 2) - (((C(29) / ((Math.PI) * C(8))) * (Math.Log(MIKAKER) - ((C(22)) ^ -1) * Math.Log(L22)) * SYUSEI)))
                     F(I, 3) = A
                 End If
 
@@ -155,9 +155,9 @@ Partial Public Class Form12
                     A = ((C(29) / (2 * Math.PI * C(8) * C(3))) * (Math.Log(C(28)) - ((C(22)) ^ -1) * Math.Log(L22))) * SYUSEI
                     F(I, 3) = A
                 Else
-                    ' A negative value under the square root gives NaN. SYUSEI scales only the
-                    ' square-root term.
-                    A = C(2) - Math.Sqrt((C(2) ^ 2) - (((C(29) / ((Math.PI) * C(8))) * (Math.Log(C(28)) - ((C(22)) ^ -1) * Math.Log(L22))))) * SYUSEI
+                    ' A negative value under the square root gives NaN. SYUSEI scales the log
+                    ' term under the root.
+                    A = C(2) - Math.Sqrt((C(2) ^ 2) - (((C(29) / ((Math.PI) * C(8))) * (Math.Log(C(28)) - ((C(22)) ^ -1) * Math.Log(L22)) * SYUSEI)))
                     F(I, 3) = A
                 End If
                 F(I, 0) = I + 1
