@@ -45,7 +45,7 @@ Public Class WholeProjectTests
                             f.Button301.PerformClick()
                         End Sub)
         ' GL 2 m, S 4 m, rw 0.3, FL 8, ξ 0.8, W 10, t 5, two layers: 5 m at 0.001 and 20 m at 0.002 cm/sec.
-        Answer("Yes", "Yes", "Yes", "Yes")
+        Answer("Yes")
         Enter(Of Form4)(Sub(f)
                             Fill(f, "TextBox401", "2", "TextBox404", "4", "TextBox405", "0.3", "TextBox406", "8",
                                  "TextBox407", "0.8", "TextBox409", "0.1", "TextBox410", "1.2", "TextBox23", "10", "TextBox21", "5",
