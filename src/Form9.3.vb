@@ -392,6 +392,8 @@ Partial Public Class Form9
                 HTAN(11) = D(13)
                 TextBox1.Text = "DW設置数を変更してください。" & vbCrLf & "単一井戸の計算においては群井戸に比べ揚水量" & vbCrLf & "が大きくなりますので注意して下さい。"
             End If
+            ' The print (nd of Qw = nd × q) and Form12 read the count as C(22) on this path too.
+            C(22) = HTAN(11)
         End If
 
         ''結果の出力

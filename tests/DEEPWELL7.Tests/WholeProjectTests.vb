@@ -20,17 +20,19 @@ Public Class WholeProjectTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub SteadyGroupWellProjectRunsThroughEveryFormAndPrintsEveryPage()
+    ''' <summary>GUN 1 = group well, 2 = the excavation as a single well (Form9's other path).</summary>
+    <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    Public Sub SteadyProjectRunsThroughEveryFormAndPrintsEveryPage(gun As Integer)
         NewProject()
-        ' Basic data: steady, R by formula, unconfined, TEKIYOU 4 (partial penetration), group
-        ' well, k in cm/sec, no wall, whole-aquifer mean, influence circle ignored, partial well.
+        ' Basic data: steady, R by formula, unconfined, TEKIYOU 4 (partial penetration), GUN, k in cm/sec, no wall, whole-aquifer mean, influence circle ignored, partial well.
         Answer("Yes")
         Enter(Of Form2)(Sub(f)
                             f.TextBox201.Text = "結合試験"
                             Dim boxes = {f.ComboBox201, f.ComboBox202, f.ComboBox203, f.ComboBox204, f.ComboBox205,
                                          f.ComboBox206, f.ComboBox207, f.ComboBox208, f.ComboBox209, f.ComboBox210}
-                            Dim index = {0, 0, 1, 3, 0, 3, 1, 0, 0, 1}
+                            Dim index = {0, 0, 1, 3, gun - 1, 3, 1, 0, 0, 1}
                             For i As Integer = 0 To 9
                                 boxes(i).SelectedIndex = index(i)
                             Next
@@ -85,9 +87,12 @@ Public Class WholeProjectTests
         Dim qw = Math.PI * k * (23 ^ 2 - 19 ^ 2) / (Math.Log(r) - Math.Log(25.0 ^ 4 * 15 ^ 2 * 20 ^ 2) / 8) / gamma
         Dim q = 2 * Math.PI * 8 * 0.3 * (Math.Sqrt(k / 60) / 15) * 60 * 0.8
         Assert.Equal(r, RecD(119), 9)
-        Assert.Equal(qw, RecD(120), 9)
-        Assert.Equal(q, RecD(126), 9)
-        Assert.Equal(6.0, RecD(127))
+        If gun = 1 Then
+            Assert.Equal(qw, RecD(120), 9)
+            Assert.Equal(q, RecD(126), 9)
+            Assert.Equal(6.0, RecD(127))
+        End If
+        ' nd, which the print and Form12 read on both paths.
         Assert.Equal(8.0, RecD(128))
         Assert.Equal(8 * q, RecD(132), 9)
         Enter(Of Form10)(Sub(f)
