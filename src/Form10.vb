@@ -23,17 +23,10 @@ Public Class Form10
         For I = 14 To 36
             FileGet(filenum, U(I), I + 234)
         Next I
-        FileGet(filenum, D(13), 66)
         FileGet(filenum, HTAN(3), 88)
         FileGet(filenum, DWCL, 82)
-        FileGet(filenum, D(21), 708)
-        FileGet(filenum, D(22), 709)
-        J = 720
-        For I = 0 To 39
-            FileGet(filenum, X(1, I), J)
-            FileGet(filenum, Y(1, I), J + 1)
-            J = J + 2
-        Next I
+        ' D(13), the wells and the virtual-well centre D(21)/D(22).
+        Call Form18.KEIKAKUGET()
         FileGet(filenum, FORU, 289)
         FileGet(filenum, IDO, 291)
         FileGet(filenum, GKAN, 296)
@@ -98,8 +91,9 @@ Public Class Form10
         C(23) = C(4)
         C(27) = C(12)
         C(28) = C(13)
-        ' The bottom the Sx' legend names: the aquifer bottom H for single TEKIYOU 3 and group
-        ' TEKIYOU 1 and 3, otherwise the well bottom (GOPRI.11 SVIEW(7) - C(1)).
+        ' The bottom the Sx' legend names: the aquifer bottom H for single TEKIYOU 3, group
+        ' TEKIYOU 1 and 3 and a fully penetrating well (IDO 1), otherwise the well bottom
+        ' (GOPRI.11 SVIEW(7) - C(1)).
         If TEKIYOU = 3 Or (GUN = 1 And TEKIYOU = 1) Or IDO = 1 Then
             H0 = C(2)
         ElseIf C(0) = 1 Then

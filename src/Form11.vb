@@ -13,14 +13,11 @@ Public Class Form11
         For I = 0 To 13
             FileGet(filenum, U(I), I + 50)
         Next I
-        FileGet(filenum, D(13), 66)
         FileGet(filenum, C(13), 119)
-        J = 720
+        ' D(13) and the wells; W(1,i) are their distances from P.
+        Call Form18.KEIKAKUGET()
         For I = 0 To 39
-            FileGet(filenum, X(1, I), J)
-            FileGet(filenum, Y(1, I), J + 1)
             FileGet(filenum, W(1, I), 600 + I)
-            J = J + 2
         Next I
         FileGet(filenum, IDO, 291)
         FileGet(filenum, SYUSEI, 316)

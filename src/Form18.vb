@@ -61,7 +61,7 @@ Public Class Form18
     ''' <summary>
     ''' Reads from the open filenum what the planned position rests on: Z(0..2) (records 70..72),
     ''' the excavation's centroid D(21)/D(22) (708/709), the well count D(13) (66) and the wells
-    ''' X(1,i)/Y(1,i) (720 + 2i / 721 + 2i). Form6 reads them through here too.
+    ''' X(1,i)/Y(1,i) (720 + 2i / 721 + 2i). Form6, Form10 and Form11 read them through here too.
     ''' </summary>
     Friend Shared Sub KEIKAKUGET()
         For I = 0 To 2

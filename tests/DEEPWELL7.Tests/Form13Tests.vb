@@ -1,20 +1,10 @@
 ''' <summary>Form13 揚水ポンプの選定: the pump chosen from the list or typed, and its capacity.</summary>
 Public Class Form13Tests
     Implements IDisposable
-    Private ReadOnly Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private ReadOnly Typed As New Queue(Of String)
     Private WithEvents Typist As New Timer With {.Interval = 50}
 
-    ''' <summary>
-    ''' The pump name is a String record, written in the culture's ANSI code page: the program's
-    ''' Japanese culture (code page 932) keeps it, where the invariant one would store "?".
-    ''' </summary>
-    Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ja-JP")
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        Threading.Thread.CurrentThread.CurrentCulture = Culture
         Typist.Dispose()
     End Sub
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Form9 揚水量・ディープウエル本数の決定: 計算処理 runs TEIZYOU/HITEIZYOU by D(0), and the well
 ''' count change writes the adopted count.
