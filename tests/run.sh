@@ -16,10 +16,12 @@ lpstat -d 2>/dev/null | grep -q PDF || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/
 dotnet build tests/DEEPWELL7.Tests/DEEPWELL7.Tests.vbproj -nologo -v q
 out=tests/DEEPWELL7.Tests/bin/Debug/net48
 results=$(mktemp -u)
+# Mono's file dialog keeps its last folder in $HOME/.mono: a folder since removed hangs the dialog,
+# so the tests run with a home of their own.
+runner=$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 run() {
-  rm -f "$results"; status=0
-  (cd "$out" && LANG=ja_JP.UTF-8 MONO_IOMAP=all timeout 1200 xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
-    DEEPWELL7.Tests.dll -noshadow -xml "$results" "$@") || status=$?
+  rm -f "$results"; status=0; home=$(mktemp -d)
+  (cd "$out" && HOME=$home LANG=ja_JP.UTF-8 MONO_IOMAP=all timeout 300 xvfb-run -a mono "$runner" DEEPWELL7.Tests.dll -noshadow -xml "$results" "$@") || status=$?
 }
 run "$@"
 # libgdiplus can abort in its font finalizer (a native double free) before any result is written:
