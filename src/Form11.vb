@@ -112,16 +112,27 @@ Public Class Form11
 
 #Region "非定常状態の計算"
     ''' <summary>
+    ''' The per-well rate Qbi = T·S/nd/(0.0796·Wi(u)) of Form9.5 (without f), u taken at each
+    ''' well's distance W(1,i) from P. Form12 takes the same rates for its check points.
+    ''' </summary>
+    Friend Shared Function QBIKEISAN() As Double()
+        Dim QBI(39) As Double
+        For I = 0 To D(13) - 1
+            U1 = (W(1, I) ^ 2) * U(8) / (4 * T(19) * U(9))
+            QBI(I) = T(19) * U(2) / D(13) / (0.0796 * Math.Log(2.25 / (4 * U1)))
+        Next I
+        Return QBI
+    End Function
+
+    ''' <summary>
     ''' Sections 5 and 6, unsteady: Qbi = T·S/nd/(0.0796·Wi(u)) at each well's distance from P,
     ''' ΣQbi, qb = f·ΣQbi/nd and, for each well, Sx = Σ 0.0796·Qbi·Wi(u)/T (rw for itself),
     ''' Hx, Lw and qo = T·Sx/(0.0796·W(u))·ξ.
     ''' </summary>
     Private Sub FORM11HITEIZYOU()
-        Dim QBI(39) As Double
+        Dim QBI() As Double = QBIKEISAN()
         U(33) = 0
         For I = 0 To D(13) - 1
-            U1 = (W(1, I) ^ 2) * U(8) / (4 * T(19) * U(9))
-            QBI(I) = T(19) * U(2) / D(13) / (0.0796 * Math.Log(2.25 / (4 * U1)))
             U(33) = U(33) + QBI(I)
         Next I
         U(34) = U(2)

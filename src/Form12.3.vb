@@ -10,18 +10,17 @@ Partial Public Class Form12
         ' The planned drawdown S of the unsteady state.
         U(37) = U(2)
         ' Sn = Σ Sni over the wells, Sni = 0.0796·Qbi·Wi(u)/T, ui = xni²·s/(4T·t) (GOPRI27), with
-        ' Wi(u) = Log(2.25/(4u)) and T = T(19), s = U(8), t = U(9) as in Form9.5. Qbi is the per-well
-        ' rate T·S/nd/(0.0796·Wi(u)) of Form9.5 (without f), its u taken at the distance W(1,i)
-        ' from the planned point, so that Sn there comes out as S. A well on the point is skipped.
+        ' Wi(u) = Log(2.25/(4u)) and T = T(19), s = U(8), t = U(9) as in Form9.5. Qbi is Form11's
+        ' per-well rate T·S/nd/(0.0796·Wi(u)), its u taken at the distance W(1,i) from the planned
+        ' point, so that Sn there comes out as S. A well on the point is skipped.
+        Dim QBI() As Double = Form11.QBIKEISAN()
         For I = 0 To D(16) - 1
             A = 0
             For I1 = 0 To D(13) - 1
                 L11 = Math.Sqrt(((X(2, I) - X(1, I1)) ^ 2) + ((Y(2, I) - Y(1, I1)) ^ 2))
                 If L11 > 0 Then
-                    U1 = (W(1, I1) ^ 2) * U(8) / (4 * T(19) * U(9))
-                    Q = T(19) * U(2) / D(13) / (0.0796 * Math.Log(2.25 / (4 * U1)))
                     U1 = (L11 ^ 2) * U(8) / (4 * T(19) * U(9))
-                    A = A + 0.0796 * Q * Math.Log(2.25 / (4 * U1)) / T(19)
+                    A = A + 0.0796 * QBI(I1) * Math.Log(2.25 / (4 * U1)) / T(19)
                 End If
             Next I1
             H(I, 0) = I + 1
