@@ -31,7 +31,7 @@ Partial Public Class Form4
         FileClose(filenum)
         If TIKA = 1 Then
             TextBox403.ReadOnly = True
-            SANTEIF4 = SANTEI
+            SANTEIF4 = 0
         Else
             TextBox403.ReadOnly = True
             SANTEIF4 = SANTEI
@@ -492,7 +492,7 @@ Partial Public Class Form4
         D4 = DT(0, 1)
         ' HS(I) is the depth to the bottom of layer I+1 and HK(6) is the total depth. Example: 5
         ' and 3 give HS(0) = 5, HS(1) = 8, HK(6) = 8.
-        For I = 0 To I1
+        For I = 0 To I1 - 1
             HK(6) = HK(6) + DT(I, 0)
             HS(I) = HK(6)
         Next I
@@ -503,7 +503,7 @@ Partial Public Class Form4
         ' and I3 is its 1-based index. Because the test is strict, a level exactly on a boundary
         ' falls in the lower layer. I3 stays 0 when C(1) is at or below the bottom of the last
         ' layer.
-        For I = 0 To I1
+        For I = 0 To I1 - 1
             T1 = T1 + DT(I, 0)
             If C(1) < T1 Then
                 HK(4) = T1 - C(1)
@@ -517,7 +517,7 @@ Partial Public Class Form4
         ' Same search for the lowered level C(1)+C(4). T2 is the depth to the top of the layer, so
         ' HK(9) is the depth into that layer. Example: C(1) = 2, C(4) = 4, layers 5 and 3 give
         ' HK(9) = 1, I5 = 2.
-        For I = 0 To I1
+        For I = 0 To I1 - 1
             If I = 0 Then
                 T2 = 0
             Else

@@ -488,7 +488,7 @@ Partial Public Class Form5
         D4 = DT(0, 1)
         ' HS(i) is the depth from the ground surface to the bottom of layer i+1. HK(6) is the
         ' total thickness of the counted layers.
-        For I = 0 To I1
+        For I = 0 To I1 - 1
             HK(6) = HK(6) + DT(I, 0)
             HS(I) = HK(6)
         Next I
@@ -498,7 +498,7 @@ Partial Public Class Form5
         ' Finds the layer that holds the initial water level. I3 is its 1-based index and HK(4) is
         ' its thickness below that level. With layers 3, 4 and 5 and U(0) = 5, I3 = 2 and HK(4) =
         ' 2. A level exactly on a boundary falls into the lower layer.
-        For I = 0 To I1
+        For I = 0 To I1 - 1
             T1 = T1 + DT(I, 0)
             If U(0) < T1 Then
                 HK(4) = T1 - U(0)
@@ -511,7 +511,7 @@ Partial Public Class Form5
         T2 = 0
         ' Finds the layer that holds the design level U(0)+U(2). With layers 3, 4 and 5 and a
         ' design level of 9, I5 = 3 and HK(9) = 9 - 7 = 2.
-        For I = 0 To I1
+        For I = 0 To I1 - 1
             If I = 0 Then
                 T2 = 0
             Else

@@ -616,7 +616,6 @@ Partial Class Form5
         Me.TextBox26.Size = New System.Drawing.Size(88, 24)
         Me.TextBox26.TabIndex = 151
         Me.TextBox26.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.TextBox26.Visible = False
         '
         'Label23
         '
@@ -628,7 +627,6 @@ Partial Class Form5
         Me.Label23.TabIndex = 150
         Me.Label23.Text = "止水壁の深さ(地表から先端まで)　  　Lw (m)"
         Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label23.Visible = False
         '
         'TextBox25
         '
@@ -640,7 +638,6 @@ Partial Class Form5
         Me.TextBox25.Size = New System.Drawing.Size(88, 24)
         Me.TextBox25.TabIndex = 149
         Me.TextBox25.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.TextBox25.Visible = False
         '
         'Label22
         '
@@ -652,7 +649,6 @@ Partial Class Form5
         Me.Label22.TabIndex = 148
         Me.Label22.Text = "止水壁の厚さ　 　 　　　　    　  　ｄ (m)"
         Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label22.Visible = False
         '
         'TextBox24
         '
@@ -664,7 +660,6 @@ Partial Class Form5
         Me.TextBox24.Size = New System.Drawing.Size(152, 24)
         Me.TextBox24.TabIndex = 147
         Me.TextBox24.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.TextBox24.Visible = False
         '
         'Label21
         '
@@ -676,7 +671,6 @@ Partial Class Form5
         Me.Label21.TabIndex = 146
         Me.Label21.Text = "止水壁の透水係数                  Kw(m/min)"
         Me.Label21.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label21.Visible = False
         '
         'TextBox22
         '

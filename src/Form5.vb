@@ -184,14 +184,6 @@ Partial Public Class Form5
         FileClose(filenum)
 
 
-        ' The values are loaded, but with NEWF at 999999 nothing is displayed and the cleared
-        ' boxes stay empty.
-        If NEWF = 999999 Then Exit Sub
-
-        If D(0) = 1 Then
-            GroupBox503.Enabled = False '部分貫入 完全貫入のラジオボタン グレー
-        End If
-
         ' Any U(39) other than 1 or 2 checks neither button and leaves D4 and SANTEIF4 as they
         ' were, and TextBox2 then shows that old D4.
         If U(39) = 1 Then
@@ -205,6 +197,13 @@ Partial Public Class Form5
             D4 = KEISU(1)
         End If
 
+        ' The values are loaded and the mean of basic data is ticked, but with NEWF at 999999
+        ' nothing else is displayed and the cleared boxes stay empty.
+        If NEWF = 999999 Then Exit Sub
+
+        If D(0) = 1 Then
+            GroupBox503.Enabled = False '部分貫入 完全貫入のラジオボタン グレー
+        End If
 
         ' TEKIYOU outside 1 to 12 leaves TextBox22 unchanged.
         Select Case TEKIYOU
@@ -249,7 +248,7 @@ Partial Public Class Form5
 
         ' Permeabilities get ten decimals so very small values such as 0.0000123 still show digits
         ' instead of rounding to 0.000.
-        TextBox508.Text = Format(U(7), "###,##0.0000000000")
+        TextBox508.Text = Format(KEISU(11), "###,##0.0000000000")
         TextBox509.Text = Format(U(8), "###,##0.0000000000")
 
         TextBox510.Text = Format(U(9), "###,###,##0.000")

@@ -80,4 +80,39 @@ Public Class Form4Tests
                                              {f4.TextBox1.Text, f4.TextBox2.Text, f4.TextBox3.Text, f4.TextBox4.Text})
                             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ConfinedTakesTheWholeAquiferMeanWhateverBasicDataChose()
+        ' Confined (TEKIYOU 1), with the drawdown-range mean chosen in basic data.
+        BasicData()
+        Put(38, 1.0, 80, 1.0, 299, 1.0, 300, 1.0)
+        Msg = MsgBoxResult.Ok
+        WithForm(New Form4, Sub(f)
+                                Fill(f, "TextBox401", "3", "TextBox404", "6", "TextBox405", "0.3", "TextBox406", "8",
+                                     "TextBox407", "0.8", "TextBox409", "0.1", "TextBox410", "1.2",
+                                     "TextBox1", "5", "TextBox2", "0", "TextBox3", "10", "TextBox4", "0.01",
+                                     "TextBox5", "15", "TextBox6", "0.03", "TextBox7", "10", "TextBox8", "0.005")
+                                Answer("Yes")
+                                CType(f, Form4).Button401.PerformClick()
+                            End Sub)
+        ' Layers 2 to 4 (35 m) carry 0.01·10 + 0.03·15 + 0.005·10 = 0.6.
+        Assert.Equal(0.6 / 35, RecD(46), 12)
+        Assert.Equal(0.6 / 35, RecD(314), 12)
+    End Sub
+
+    <Fact>
+    Public Sub TenLayersAreSaved()
+        BasicData()
+        Msg = MsgBoxResult.Ok
+        WithForm(New Form4, Sub(f)
+                                FillTwoLayers(CType(f, Form4))
+                                For i As Integer = 1 To 20
+                                    f.Controls.Find("TextBox" & i, True)(0).Text = If(i Mod 2 = 1, "2", "0.001")
+                                Next
+                                Answer("Yes")
+                                CType(f, Form4).Button401.PerformClick()
+                            End Sub)
+        Assert.Equal(2.0, RecD(1219), 9)
+        Assert.Equal(0.001, RecD(314), 12)
+    End Sub
 End Class

@@ -14,7 +14,6 @@ Public Class Form5Tests
 
     ''' <summary>Two layers, 5 m at 0.001 and 10 m at 0.002, below a level 2 m deep; 1440 min of pumping.</summary>
     Private Sub FillTwoLayers(f As Form5)
-        f.Radio502.Checked = True
         Fill(f, "TextBox501", "2", "TextBox503", "4", "TextBox504", "0.3", "TextBox505", "5",
              "TextBox506", "8", "TextBox507", "0.8", "TextBox509", "0.1", "TextBox510", "1440",
              "TextBox511", "1.2", "TextBox1", "5", "TextBox2", "0.001", "TextBox3", "10", "TextBox4", "0.002")
@@ -77,7 +76,8 @@ Public Class Form5Tests
     <Fact>
     Public Sub LoadShowsTheSavedLayerTable()
         BasicData()
-        Put(1201, 5.0, 1202, 0.001, 1203, 10.0, 1204, 0.002, 304, 0.001, 305, 0.002)
+        Put(1201, 5.0, 1202, 0.001, 1203, 10.0, 1204, 0.002, 304, 0.001, 305, 0.002, 302, 2.0, 303, 60.0,
+            314, 0.0015, 57, 0.09)
         ' A project opened in a new session: the layer globals hold nothing yet.
         Array.Clear(KEISU, 0, KEISU.Length) : Array.Clear(DT, 0, DT.Length)
         NEWF = 99999
@@ -86,6 +86,61 @@ Public Class Form5Tests
                                 Assert.True(f5.Radio502.Checked)
                                 Assert.Equal({"5.000", "0.0010000000", "10.000", "0.0020000000"},
                                              {f5.TextBox1.Text, f5.TextBox2.Text, f5.TextBox3.Text, f5.TextBox4.Text})
+                                ' The mean k in the unit of its label (m/sec), not U(7) in m/min.
+                                Assert.Contains("K(m/sec)", f5.Label508.Text)
+                                Assert.Equal("0.0015000000", f5.TextBox508.Text)
                             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewProjectTakesTheMeanOfBasicData()
+        ' Unconfined, with the drawdown-range mean chosen in basic data; the program starts with
+        ' the whole-aquifer mean.
+        BasicData()
+        Put(80, 1.0)
+        SANTEIF4 = 0
+        Msg = MsgBoxResult.Ok
+        WithForm(New Form5, Sub(f)
+                                FillTwoLayers(CType(f, Form5))
+                                Answer("Yes")
+                                CType(f, Form5).Button501.PerformClick()
+                            End Sub)
+        ' The 4 m of drawdown: 3 m of layer 1 and 1 m of layer 2.
+        Assert.Equal((0.001 * 3 + 0.002 * 1) / 4, RecD(314), 12)
+    End Sub
+
+    <Fact>
+    Public Sub NewProjectWithAWallShowsAndSavesItsInputs()
+        BasicData()
+        Put(7, 20.0, 319, 1)
+        D(4) = 20
+        Msg = MsgBoxResult.Ok
+        WithForm(New Form5, Sub(f)
+                                Dim f5 = CType(f, Form5)
+                                Assert.True(f5.TextBox24.Visible AndAlso f5.TextBox25.Visible AndAlso f5.TextBox26.Visible)
+                                FillTwoLayers(f5)
+                                Fill(f, "TextBox25", "0.5", "TextBox26", "16", "TextBox24", "0.0005")
+                                Answer("Yes")
+                                f5.Button501.PerformClick()
+                            End Sub)
+        Assert.Equal(0.5, RecD(322), 9)
+        Assert.Equal(16.0, RecD(326), 9)
+        Assert.Equal(9999, NEW5)
+    End Sub
+
+    <Fact>
+    Public Sub TenLayersAreSaved()
+        BasicData()
+        Msg = MsgBoxResult.Ok
+        WithForm(New Form5, Sub(f)
+                                FillTwoLayers(CType(f, Form5))
+                                For i As Integer = 1 To 20
+                                    f.Controls.Find("TextBox" & i, True)(0).Text = If(i Mod 2 = 1, "2", "0.001")
+                                Next
+                                Answer("Yes")
+                                CType(f, Form5).Button501.PerformClick()
+                            End Sub)
+        Assert.Equal(2.0, RecD(1219), 9)
+        Assert.Equal(0.001, RecD(314), 12)
     End Sub
 End Class
