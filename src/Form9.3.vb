@@ -233,7 +233,7 @@ Partial Public Class Form9
                         ElseIf I = I2 Then    '井戸の最下流井戸i2
                             ML = MU - HK(9)
                         Else
-                            ML = MU - DT(I1, 0)
+                            ML = MU - DT(I - 1, 0)
                         End If
                         WRS(I + 10) = (Math.PI * DT(I - 1, 1) * (MU ^ 2 - ML ^ 2) / (Math.Log(WRS(I)) - 1 / D(13) * Math.Log(T(51)))) / SYUSEI
                         MU = ML
@@ -305,7 +305,7 @@ Partial Public Class Form9
                             ElseIf I = I2 Then    '井戸の最下流井戸i2
                                 ML = MU - HK(9)
                             Else
-                                ML = MU - DT(I1, 0)
+                                ML = MU - DT(I - 1, 0)
                             End If
                             ' Every well uses the radius of well I1, WRS(I1), not its own.
                             WRS(I + 10) = (2 * Math.PI * DT(I - 1, 1) * C(3) * (MU - ML) / Math.Log(WRS(I1) / C(12)))
@@ -320,7 +320,7 @@ Partial Public Class Form9
                             ElseIf I = I2 Then    '井戸の最下流井戸i2
                                 ML = MU - HK(9)
                             Else
-                                ML = MU - DT(I1, 0)
+                                ML = MU - DT(I - 1, 0)
                             End If
                             WRS(I + 10) = (2 * Math.PI * DT(I - 1, 1) * C(3) * (MU - ML) / Math.Log(WRS(I1) / C(12)))
                             MU = ML
@@ -333,7 +333,7 @@ Partial Public Class Form9
                             ElseIf I = I2 Then    '井戸の最下流井戸i2
                                 ML = MU - HK(9)
                             Else
-                                ML = MU - DT(I1, 0)
+                                ML = MU - DT(I - 1, 0)
                             End If
                             WRS(I + 10) = (Math.PI * DT(I - 1, 1) * (MU ^ 2 - ML ^ 2) / Math.Log(WRS(I1) / C(12)))
                             MU = ML
@@ -347,7 +347,7 @@ Partial Public Class Form9
                             ElseIf I = I2 Then    '井戸の最下流井戸i2
                                 ML = MU - HK(9)
                             Else
-                                ML = MU - DT(I1, 0)
+                                ML = MU - DT(I - 1, 0)
                             End If
                             WRS(I + 10) = Math.PI * DT(I - 1, 1) * (MU ^ 2 - ML ^ 2) / Math.Log(WRS(I1) / C(12)) * FORU
                             MU = ML

@@ -298,33 +298,36 @@ Partial Public Class Form9
                     Next I
                 Next I3
             Else
-                For I = I1 To I2
-                    If I = I1 Then
-                        If HDW(I) > HK(4) Then
-                            U1 = (W(1, I3 - 1) ^ 2) * U(8) / (4 * HK(1) * T(18) * U(9))
-                            Q11 = Math.Log(2.25 / (4 * U1))
-                            WRT(I + 10) = WRT(I + 10) _
-                            + T(19) * HK(4) / (0.0796 * Q11)
+                ' As in the confined branch, every layer total covers all D(13) wells.
+                For I3 = 1 To D(13)
+                    For I = I1 To I2
+                        If I = I1 Then
+                            If HDW(I) > HK(4) Then
+                                U1 = (W(1, I3 - 1) ^ 2) * U(8) / (4 * HK(1) * T(18) * U(9))
+                                Q11 = Math.Log(2.25 / (4 * U1))
+                                WRT(I + 10) = WRT(I + 10) _
+                                + T(19) * HK(4) / (0.0796 * Q11)
+                            Else
+                                U1 = (W(1, I3 - 1) ^ 2) * U(8) / (4 * HK(1) * T(18) * U(9))
+                                Q11 = Math.Log(2.25 / (4 * U1))
+                                WRT(I + 10) = WRT(I + 10) _
+                                + T(19) * HDW(I) / (0.0796 * Q11)
+                            End If
                         Else
-                            U1 = (W(1, I3 - 1) ^ 2) * U(8) / (4 * HK(1) * T(18) * U(9))
-                            Q11 = Math.Log(2.25 / (4 * U1))
-                            WRT(I + 10) = WRT(I + 10) _
-                            + T(19) * HDW(I) / (0.0796 * Q11)
+                            If I = I2 Then
+                                U1 = (W(1, I3 - 1) ^ 2) * U(8) / (4 * HK(1) * T(18) * U(9))
+                                Q11 = Math.Log(2.25 / (4 * U1))
+                                WRT(I + 10) = WRT(I + 10) _
+                                + T(19) * HK(9) / (0.0796 * Q11)
+                            Else
+                                U1 = (W(1, I3 - 1) ^ 2) * U(8) / (4 * HK(1) * T(18) * U(9))
+                                Q11 = Math.Log(2.25 / (4 * U1))
+                                WRT(I + 10) = WRT(I + 10) _
+                                + T(19) * HDW(I) / (0.0796 * Q11)
+                            End If
                         End If
-                    Else
-                        If I = I2 Then
-                            U1 = (W(1, I3 - 1) ^ 2) * U(8) / (4 * HK(1) * T(18) * U(9))
-                            Q11 = Math.Log(2.25 / (4 * U1))
-                            WRT(I + 10) = WRT(I + 10) _
-                            + T(19) * HK(9) / (0.0796 * Q11)
-                        Else
-                            U1 = (W(1, I3 - 1) ^ 2) * U(8) / (4 * HK(1) * T(18) * U(9))
-                            Q11 = Math.Log(2.25 / (4 * U1))
-                            WRT(I + 10) = WRT(I + 10) _
-                            + T(19) * HDW(I) / (0.0796 * Q11)
-                        End If
-                    End If
-                Next I
+                    Next I
+                Next I3
             End If
         End If
         If EIKYO = 1 Then

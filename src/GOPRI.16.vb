@@ -524,7 +524,7 @@ Partial Public Class GOPRI
                 ElseIf I = I2 Then
                     ML = MU - HK(9)
                 Else
-                    ML = MU - DT(I1, 0)
+                    ML = MU - DT(I - 1, 0)
                 End If
                 BSE2 = Format(MU, "###,##0.000")
                 BSE3 = Format(ML, "###,##0.000")

@@ -106,4 +106,45 @@ Public Class Form9Tests
                                 Assert.Equal(7.0, RecD(76))     ' HTAN(11)
                             End Sub)
     End Sub
+
+    ''' <summary>
+    ''' 影響圏を無視しない, unconfined, 4 wells at 20 m: basic data and the wells' records, the
+    ''' layer table entered in the groundwater form (3, 2, 4 and 10 m, all at k = 0.006 m/min),
+    ''' then 計算処理.
+    ''' </summary>
+    Private Sub LayerByLayer(d0 As Double, state As Form, ParamArray entries As String())
+        NewProject()
+        Put(3, d0, 5, 1.0, 13, 10.0, 38, 2.0, 80, 0.0, 81, 1.0, 291, 1.0, 299, 3.0, 300, 2.0, 301, 1.0,
+            302, 1.0, 303, 1.0, 319, 2, 707, 2.0, 66, 4.0, 710, 10000.0, 600, 20.0, 601, 20.0, 602, 20.0, 603, 20.0)
+        NEW2 = 9999
+        Msg = MsgBoxResult.Ok
+        WithForm(state, Sub(f)
+                            Fill(f, entries)
+                            Fill(f, "TextBox1", "3", "TextBox2", "0.006", "TextBox3", "2", "TextBox4", "0.006",
+                                 "TextBox5", "4", "TextBox6", "0.006", "TextBox7", "10", "TextBox8", "0.006")
+                            Answer("Yes")
+                            Ctl(Of Button)(f, If(d0 = 1, "Button401", "Button501")).PerformClick()
+                        End Sub)
+        WithForm(New Form9, Sub(f) CType(f, Form9).Button903.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub SteadyLayerRatesTakeEachLayersOwnBand()
+        ' Water 1 m deep, S = 9.5: the bands are 2, 2, 4 and 1.5 m, from H = 18 m down to 8.5 m.
+        LayerByLayer(1, New Form4, "TextBox401", "1", "TextBox404", "9.5", "TextBox405", "0.3", "TextBox406", "8",
+                     "TextBox407", "0.8", "TextBox409", "0.1", "TextBox410", "1.2")
+        ' One k: the layers' π·k·(Hi² − hi²) add up to π·k·(H² − h²).
+        Dim r = 3000 * 9.5 * Math.Sqrt(0.006 / 60)
+        Assert.Equal(Math.PI * 0.006 * (18 ^ 2 - 8.5 ^ 2) / (Math.Log(r) - Math.Log(10000) / 4), RecD(120), 9)
+    End Sub
+
+    <Fact>
+    Public Sub UnsteadyLayerRatesCountEveryWell()
+        LayerByLayer(2, New Form5, "TextBox501", "1", "TextBox503", "9.5", "TextBox504", "0.3", "TextBox505", "5",
+                     "TextBox506", "8", "TextBox507", "0.8", "TextBox509", "0.1", "TextBox510", "1440", "TextBox511", "1.2")
+        ' Each well at 20 m draws T·S/(0.0796·W(u)) over the 9.5 m; U(16) is the mean of the 4.
+        Dim t = RecD(399)
+        Dim w = Math.Log(2.25 / (4 * 20 ^ 2 * 0.1 / (4 * t * 1440)))
+        Assert.Equal(t * 9.5 / (0.0796 * w), RecD(250), 9)
+    End Sub
 End Class
