@@ -89,6 +89,8 @@ Partial Public Class Form9
         End If
         U(14) = D(10)
         U(19) = D(10)
+        ' The drawdown time t below is taken at the same r, the virtual well radius.
+        T(12) = U(19)
         ' U1 is the Theis argument u = r²·U(8)/(4·T(19)·U(9)) with r = D(10). Math.Log(2.25/(4u))
         ' is the Cooper–Jacob log term, and 0.0796 ≈ 1/(4π). Example: u = 0.01 gives Log(56.25) ≈
         ' 4.03. The term must stay positive; u ≥ 0.5625 makes it zero or negative, and the rate
@@ -580,6 +582,7 @@ Partial Public Class Form9
         FilePut(filenum, CQW, 315)
         FilePut(filenum, T(16), 382)
         FilePut(filenum, T(17), 383)
+        FilePut(filenum, T(12), 396)
         J = 1231
         For I = 0 To 9
             FilePut(filenum, HS(I), J)

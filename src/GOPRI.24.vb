@@ -68,12 +68,13 @@ Partial Public Class GOPRI
                 ' The time formula exists for the unsteady state only.
                 .DrawString("       定常時（平衡状態）の計算のため省略する。", FONTAP, Brushes.Black, 116, 132)
             Else
-                ' A group of wells gives U(29) (record 263) with Q = U(21), one well HTAN(9)
-                ' (record 74) with Q = HTAN(3).
-                If GUN = 1 Then
-                    PTEXT(23) = PR(263) : PTEXT(24) = PR(255)
+                ' W(u) and u (records 383/382) and t = U(29) (record 263) come from the rate
+                ' Form9 used last: U(21) (record 255) layer by layer, U(30) (record 264) otherwise.
+                PTEXT(23) = PR(263)
+                If EIKYO = 1 Then
+                    PTEXT(24) = PR(255)
                 Else
-                    PTEXT(23) = PR(74) : PTEXT(24) = PR(88)
+                    PTEXT(24) = PR(264)
                 End If
                 .DrawString("       Theisの式より、計画水位低下量に達するまでの揚水時間ｔを求める。", FONTAP, Brushes.Black, 116, 132)
                 .DrawString("Ｗ(u)  ＝ 4π・ｋ・Ｂ・Ｓ／Ｑ ＝ " & PR(383), FONTAP, Brushes.Black, 188, 172)
@@ -84,7 +85,7 @@ Partial Public Class GOPRI
                 .DrawString("Ｂ：帯水層厚 ＝ " & PR(398) & " ｍ", FONTAP, Brushes.Black, 188, 328)
                 .DrawString("Ｓ：計画水位低下量 ＝ " & PR(52) & " ｍ", FONTAP, Brushes.Black, 188, 352)
                 .DrawString("Ｑ：揚水量 ＝ " & PTEXT(24) & " m3/min", FONTAP, Brushes.Black, 188, 376)
-                .DrawString("ｒ：揚水井からの距離 ＝ " & PR(396) & " ｍ", FONTAP, Brushes.Black, 188, 400)
+                .DrawString("ｒ：仮想井戸半径 ＝ " & PR(396) & " ｍ", FONTAP, Brushes.Black, 188, 400)
                 .DrawString("ｓ：貯留係数 ＝ " & PR(58), FONTAP, Brushes.Black, 188, 424)
             End If
         End With
@@ -170,6 +171,7 @@ Partial Public Class GOPRI
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
+            PrintPreviewControl1.Document.PrintController = New StandardPrintController
             PrintPreviewControl1.Document.Print()
         Catch
             MsgBox("ErrorNo=999" & vbCrLf & "プリンターの電源が入っていないか接続されていません", vbExclamation)

@@ -5,6 +5,11 @@ Partial Public Class GOPRI
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Under Mono a document the preview has drawn keeps the preview's controller, so every
+        ' page printed here gets a printing one.
+        For Each PD As PrintDocument In PageDocuments()
+            PD.PrintController = New StandardPrintController
+        Next
         Try
             ' Only this first Print is inside the Try. A printer that is off or missing stops the
             ' whole run here with the message, before any other page goes out. Errors in later

@@ -27,13 +27,13 @@ Public Class Form9Tests
     ''' Records of the input forms for a group well (GUN = 1), no influence circle (EIKYO = 0),
     ''' 4 wells, planned point at 11.18 m from each. Steady: H = 30, B = 20, S = 5, rw = 0.3,
     ''' FL = 10, ξ = 0.5, k = 0.006, f = 1.2, IDO = 2 with W = 10, T(51) = 10^4. Unsteady: the
-    ''' same values in U, s = 0.001, t = 1440, T = 0.12, B = 20, SW = 2, T(12) = 10.
+    ''' same values in U, s = 0.001, t = 1440, T = 0.12, B = 20, SW = 2.
     ''' </summary>
     Private Sub InputRecords(d0 As Double, d2 As Double)
         Put(3, d0, 4, 2.0, 5, d2, 13, 10.0, 38, 1.0, 81, 0.0, 291, 2.0, 300, 1.0, 301, 1.0, 317, 10.0,
             40, 30.0, 41, 20.0, 42, 5.0, 43, 0.3, 44, 10.0, 45, 0.5, 46, 0.006, 48, 1.2,
             51, 30.0, 52, 5.0, 53, 0.3, 54, 2.0, 56, 0.5, 57, 0.006, 58, 0.001, 59, 1440.0, 60, 1.2, 61, 300.0,
-            66, 4.0, 396, 10.0, 398, 20.0, 399, 0.12, 710, 10000.0,
+            66, 4.0, 398, 20.0, 399, 0.12, 710, 10000.0,
             600, 20.0, 601, 20.0, 602, 20.0, 603, 20.0)
     End Sub
 
@@ -146,5 +146,26 @@ Public Class Form9Tests
         Dim t = RecD(399)
         Dim w = Math.Log(2.25 / (4 * 20 ^ 2 * 0.1 / (4 * t * 1440)))
         Assert.Equal(t * 9.5 / (0.0796 * w), RecD(250), 9)
+    End Sub
+
+    <Fact>
+    Public Sub UnsteadySectionEightPrintsTheTimeAtTheVirtualWellRadiusAndTheRateOfWu()
+        NewProject()
+        InputRecords(2, 2)
+        WithForm(New Form9, Sub(f) CType(f, Form9).Button903.PerformClick())
+        ' r = D(10), and t = r²·s/(4·k·B·u) with the u saved beside it.
+        Assert.Equal(10.0, RecD(396))
+        Assert.Equal(10 ^ 2 * 0.001 / (4 * 0.006 * 20 * RecD(382)), RecD(263), 9)
+        WithForm(New GOPRI, Sub(f)
+                                Dim g = CType(f, GOPRI)
+                                ' Page 1 sets the fonts every page uses; then section 8.
+                                For Each doc In {g.PrintDocument1, g.PrintDocument17}
+                                    doc.PrintController = New Printing.PreviewPrintController()
+                                    doc.Print()
+                                Next
+                                ' The page prints that t, and a Q from which W(u) = 4π·k·B·S/Q is reproduced.
+                                Assert.Equal(Format(RecD(263), "###,###,###0.000"), PTEXT(23))
+                                Assert.InRange(4 * Math.PI * 0.006 * 20 * 5 / CDbl(PTEXT(24)) / RecD(383), 0.995, 1.005)
+                            End Sub)
     End Sub
 End Class

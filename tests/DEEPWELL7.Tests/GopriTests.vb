@@ -91,16 +91,37 @@ Public Class GopriTests
                             End Sub)
     End Sub
 
+    ''' <summary>The ids of the jobs the default printer (CUPS) has taken, done or not.</summary>
+    Private Function Jobs() As Integer()
+        Dim lpstat = Process.Start(New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim lines = lpstat.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        lpstat.WaitForExit()
+        Return lines.Select(Function(line) CInt(line.Split(" "c)(0).Split("-"c).Last())).ToArray()
+    End Function
+
     <Fact>
-    Public Sub PrintingThePreviewedPagePrintsThatDocumentOnly()
+    Public Sub PrintingAfterBrowsingTheContentsPrintsEveryPage()
         WriteProject(True)
+        Dim before = Jobs().DefaultIfEmpty(0).Max()
         WithForm(New GOPRI, Sub(f)
                                 Dim g = CType(f, GOPRI)
-                                g.ListBox1.SelectedIndex = g.ListBox1.Items.IndexOf("26:§3.揚水ポンプ")
-                                Dim preview As New PreviewPrintController()
-                                g.PrintDocument18.PrintController = preview
+                                ' The preview draws its page when it is painted: page 1 on opening, then three browsed ones.
+                                Dim paint = Sub()
+                                                For i As Integer = 1 To 10
+                                                    Application.DoEvents()
+                                                    Threading.Thread.Sleep(20)
+                                                Next
+                                            End Sub
+                                paint()
+                                For Each entry In {" 2:　  地層", "25: 8.水位低下時間", "26:§3.揚水ポンプ"}
+                                    g.ListBox1.SelectedIndex = g.ListBox1.Items.IndexOf(entry)
+                                    paint()
+                                Next
+                                g.Button1.PerformClick()
+                                Assert.Equal(35, Jobs().Count(Function(id) id > before))
+                                ' プレビューページの印刷: the previewed page, once.
                                 g.Button4.PerformClick()
-                                Assert.Single(preview.GetPreviewPageInfo())
+                                Assert.Equal(36, Jobs().Count(Function(id) id > before))
                                 Assert.Empty(Messages)
                             End Sub)
     End Sub
