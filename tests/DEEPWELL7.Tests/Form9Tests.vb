@@ -159,10 +159,8 @@ Public Class Form9Tests
         WithForm(New GOPRI, Sub(f)
                                 Dim g = CType(f, GOPRI)
                                 ' Page 1 sets the fonts every page uses; then section 8.
-                                For Each doc In {g.PrintDocument1, g.PrintDocument17}
-                                    doc.PrintController = New Printing.PreviewPrintController()
-                                    doc.Print()
-                                Next
+                                Render(g.PrintDocument1)
+                                Render(g.PrintDocument17)
                                 ' The page prints that t, and a Q from which W(u) = 4π·k·B·S/Q is reproduced.
                                 Assert.Equal(Format(RecD(263), "###,###,###0.000"), PTEXT(23))
                                 Assert.InRange(4 * Math.PI * 0.006 * 20 * 5 / CDbl(PTEXT(24)) / RecD(383), 0.995, 1.005)

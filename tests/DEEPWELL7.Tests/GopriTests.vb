@@ -33,14 +33,6 @@ Public Class GopriTests
         Next
     End Sub
 
-    ''' <summary>Renders a document through a PreviewPrintController and returns its page.</summary>
-    Private Function Render(doc As PrintDocument) As Bitmap
-        Dim preview As New PreviewPrintController()
-        doc.PrintController = preview
-        doc.Print()
-        Return CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
-    End Function
-
     ''' <summary>Whether anything is drawn in a rectangle given in page units (1/100 inch).</summary>
     Private Function Ink(page As Bitmap, x0 As Integer, y0 As Integer, x1 As Integer, y1 As Integer) As Boolean
         Dim k As Double = page.Width / 827.0

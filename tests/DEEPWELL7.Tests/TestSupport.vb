@@ -93,6 +93,14 @@ Public Module TestSupport
         End Try
     End Sub
 
+    ''' <summary>Renders a document through a PreviewPrintController and returns its page.</summary>
+    Public Function Render(doc As Printing.PrintDocument) As Bitmap
+        Dim preview As New Printing.PreviewPrintController()
+        doc.PrintController = preview
+        doc.Print()
+        Return CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
+    End Function
+
     ''' <summary>Reads a Double record of the scratch project as the program writes it.</summary>
     Public Function RecD(record As Integer) As Double
         Dim value As Double
