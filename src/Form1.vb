@@ -969,9 +969,10 @@ Public Class Form1
     ''' </summary>
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
         OpenFileDialog1.Filter = "ファイル (*.RND)|*.RND"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If OpenFileDialog1.FileName <> "" Then
+            Dim OldName As String = filename
             Try
                 filenum = FreeFile()
                 filename = OpenFileDialog1.FileName
@@ -1102,7 +1103,7 @@ Public Class Form1
                 FileGet(filenum, KANZAN, 303)
                 J = 304
                 For I = 1 To 10
-                    FileGet(filenum, KEISU(1), J)
+                    FileGet(filenum, KEISU(I), J)
                     J = J + 1
                 Next I
                 FileGet(filenum, CQW, 315)
@@ -1285,6 +1286,8 @@ Public Class Form1
             Catch
                 MsgBox("ファイルのオープンに失敗しました。" + vbCrLf _
                     + "データの種類違いかデータ数の不足です。", MsgBoxStyle.Exclamation)
+                filename = OldName
+                Exit Sub
             Finally
                 FileClose(filenum)
             End Try

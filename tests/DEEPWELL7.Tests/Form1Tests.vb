@@ -5,7 +5,7 @@ Imports System.Reflection
 Public Class Form1Tests
     ''' <summary>
     ''' Answers the next file dialog (a Mono form that holds its FileDialog in "owner") with the
-    ''' given path, pressing its 開く/保存 button.
+    ''' given path, pressing its 開く/保存 button, or with キャンセル when the path is Nothing.
     ''' </summary>
     Private Shared Sub AnswerFile(path As String)
         Dim t As New Timer With {.Interval = 50}
@@ -17,6 +17,10 @@ Public Class Form1Tests
                     t.Stop()
                     Dim dialog = owner.GetValue(box)
                     Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+                    If path Is Nothing Then
+                        CType(field("cancelButton"), Button).PerformClick()
+                        Continue For
+                    End If
                     CType(field("fileNameComboBox"), ComboBox).Text = path
                     CType(field("openSaveButton"), Button).PerformClick()
                 Next
@@ -45,22 +49,31 @@ Public Class Form1Tests
         Assert.Equal(999999, NEWF)
         Assert.Equal(999, NEW2)
 
-        ' Two values entered in between: D(0) (record 3) and C(0) (record 38).
+        ' Values entered in between: D(0) (record 3), C(0) (record 38) and KEISU(2) (record 305).
         Dim f As Integer = FreeFile()
         FileOpen(f, project, OpenMode.Random)
         FilePut(f, 2.0#, 3)
         FilePut(f, 12.5#, 38)
+        FilePut(f, 0.25#, 305)
         FileClose(f)
-        D(0) = 0 : C(0) = 0
+        D(0) = 0 : C(0) = 0 : KEISU(2) = 0
 
         AnswerFile(project)
         Run(main, "MenuItem4_Click", Nothing, EventArgs.Empty)
         Assert.Equal(2.0#, D(0))
         Assert.Equal(12.5#, C(0))
+        Assert.Equal(0.25#, KEISU(2))
         Assert.Equal("DEEPWELL", RecS(1))
         Assert.Equal(12.5#, RecD(38))
         Assert.Equal(9999, NEW2)
         Assert.Empty(Messages)
+
+        ' キャンセル opens nothing: the gates and the file name stay.
+        NEW2 = 999
+        AnswerFile(Nothing)
+        Run(New Form1, "MenuItem4_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(999, NEW2)
+        Assert.Equal(project, filename)
     End Sub
 
     <Fact>
