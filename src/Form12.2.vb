@@ -174,7 +174,7 @@ Partial Public Class Form12
         TextBox1203.Text = Format(F(0, 1), "###,##0.000")
         TextBox1204.Text = Format(F(0, 2), "###,##0.000")
         TextBox1205.Text = Format(F(0, 3), "###,##0.000")
-        If D(16) <> 1 Then
+        If D(16) > 1 Then
             TextBox1206.Text = Format(F(1, 0), "#0")
             TextBox1207.Text = Format(F(1, 1), "###,##0.000")
             TextBox1208.Text = Format(F(1, 2), "###,##0.000")

@@ -214,9 +214,9 @@ Partial Public Class Form12
             TextBox1205.Text = Format$(F(0, 3), "###,##0.000") 'スライド量
 
             ' Row 0 is always filled, and each further row k is filled only while D(16) is not k,
-            ' so D(16) = 4 fills rows 0 to 3. A value of 0, a negative value or 12 and above never
-            ' stops the chain, so all 12 rows are shown.
-            If D(16) <> 1 Then
+            ' so D(16) = 4 fills rows 0 to 3. A value of 0 or 1 fills row 0 only, and 12 and above
+            ' never stops the chain, so all 12 rows are shown.
+            If D(16) > 1 Then
                 TextBox1206.Text = Format$(F(1, 0), "#0")               '試験の Index
                 TextBox1207.Text = Format$(F(1, 1), "###,##0.000") '深度
                 TextBox1208.Text = Format$(F(1, 2), "###,##0.000") '深度
@@ -303,9 +303,9 @@ Partial Public Class Form12
             TextBox1253.Text = Format$(H(0, 2), "###,##0.000") '深度
             TextBox1254.Text = Format$(H(0, 3), "###,##0.000") 'スライド量
 
-            ' The same row cutoff as the upper section, applied to the H rows: D(16) = 1 shows
+            ' The same row cutoff as the upper section, applied to the H rows: D(16) = 0 or 1 shows
             ' only row 0, and D(16) = 12 or more shows rows 0 to 11.
-            If D(16) <> 1 Then
+            If D(16) > 1 Then
                 TextBox1255.Text = Format$(H(1, 0), "#0")               '試験の Index
                 TextBox1256.Text = Format$(H(1, 1), "###,##0.000") '深度
                 TextBox1257.Text = Format$(H(1, 2), "###,##0.000") '深度

@@ -33,6 +33,12 @@ Public Class Form12Tests
         ' The load shows the saved value of record 199, not a stale global.
         C(33) = 0 : C(34) = 0
         WithForm(New Form12, Sub(f) Assert.Equal("5.000", CType(f, Form12).TextBox1201.Text))
+        ' With no check points saved, no row past the first is filled.
+        Put(93, 0.0)
+        WithForm(New Form12, Sub(f)
+                                 CType(f, Form12).Button1203.PerformClick()
+                                 Assert.Equal("", CType(f, Form12).TextBox1206.Text)
+                             End Sub)
     End Sub
 
     <Fact>
