@@ -14,6 +14,7 @@ Public Class Form13
     '   データ宣言（変数の定義など）
     '
     Dim intHookProcHandle As Integer
+    Private CBTProcDelegate As tagCBTProc
 
     '
     '   プロシージャでタイトルバーの表示位置を移動するための
@@ -203,7 +204,8 @@ Public Class Form13
             ThreadHandle = GetCurrentThreadId()
             ' The CBT hook must be installed just before the MsgBox so that the box's activation
             ' is caught by CBTProc and the box is moved beside this form.
-            intHookProcHandle = SetWindowsHookEx(WH_CBT, AddressOf CBTProc, ProcessHandle, ThreadHandle)
+            CBTProcDelegate = AddressOf CBTProc
+            intHookProcHandle = SetWindowsHookEx(WH_CBT, CBTProcDelegate, ProcessHandle, ThreadHandle)
 
             ' The confirmation box is shown only when the hook was installed.
             If intHookProcHandle Then
@@ -211,8 +213,10 @@ Public Class Form13
             End If
 
             ' Record 2 holds the pump name and record 706 holds its rate.
-            FilePut(filenum, PONP, 2)
-            FilePut(filenum, D(17), 706)
+            If Msg <> 7 Then
+                FilePut(filenum, PONP, 2)
+                FilePut(filenum, D(17), 706)
+            End If
 
             FileClose(filenum)
 

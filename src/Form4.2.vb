@@ -638,7 +638,8 @@ Partial Public Class Form4
         intHangle = GetWindowLong(Me.Handle, -6)
         intThreadId = GetCurrentThreadId()
 
-        intHookProcHandle = SetWindowsHookEx(5, New tagCBTProc(AddressOf CBTProc), intHangle, intThreadId)
+        CBTProcDelegate = AddressOf CBTProc
+        intHookProcHandle = SetWindowsHookEx(5, CBTProcDelegate, intHangle, intThreadId)
         If intHookProcHandle <> 0 Then
             Msg = MsgBox("透水係数の平均値はOKですか", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "入力値の確認")
         End If

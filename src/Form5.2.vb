@@ -637,8 +637,9 @@ Partial Public Class Form5
         lngThread = GetCurrentThreadId()
 
         ' フックを仕掛ける
+        CBTProcDelegate = AddressOf CBTProc
         intHookProcHandle = SetWindowsHookEx(WH_CBT, _
-                                             AddressOf CBTProc, _
+                                             CBTProcDelegate, _
                                              lngInstance, _
                                              lngThread)
         If intHookProcHandle Then

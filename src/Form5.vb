@@ -16,6 +16,7 @@ Partial Public Class Form5
     '   データ宣言（変数の定義など）
     '
     Dim intHookProcHandle As Integer
+    Private CBTProcDelegate As tagCBTProc
 
     '
     '   プロシージャでタイトルバーの表示位置を移動するための

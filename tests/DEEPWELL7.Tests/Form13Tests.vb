@@ -41,6 +41,22 @@ Public Class Form13Tests
         Assert.Equal(10.0, RecD(706))
         Dim menu = Application.OpenForms.OfType(Of Form8)().Single()
         menu.Close()
+        ' No keeps the saved pump, and a fresh Form13 asks again.
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each again In Application.OpenForms.OfType(Of Form13)().Where(Function(form) form.Modal).ToList()
+                                        closer.Stop()
+                                        again.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        WithForm(New Form13, Sub(f)
+                                 CType(f, Form13).ComboBox1301.Text = "口径  150㎜　 2.55m3/min"
+                                 Answer("No")
+                                 CType(f, Form13).Button1303.PerformClick()
+                             End Sub)
+        Assert.Equal("口径  300㎜  10.00m3/min", RecS(2))
+        Assert.Equal(10.0, RecD(706))
     End Sub
 
     <Fact>
