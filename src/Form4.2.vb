@@ -524,7 +524,7 @@ Partial Public Class Form4
                 T2 = T2 + DT(I - 1, 0)
             End If
             T1 = T1 + DT(I, 0)
-            If C(1) + C(4) < T1 Then
+            If C(1) + C(4) <= T1 Then
                 HK(9) = C(1) + C(4) - T2
                 HK(8) = I + 1
                 I5 = I + 1

@@ -129,7 +129,7 @@ Partial Public Class Form5
         If U(8) < 0 Then
             Msg = MsgBox("貯留係数は0以上です", , "貯留係数入力ミス")
         End If
-        If U(9) < 0 Then
+        If U(9) <= 0 Then
             Msg = MsgBox("揚水継続時間は0以上です", , "揚水継続時間入力ミス")
         End If
         If U(10) < 0 Then
@@ -518,7 +518,7 @@ Partial Public Class Form5
                 T2 = T2 + DT(I - 1, 0)
             End If
             T1 = T1 + DT(I, 0)
-            If U(0) + U(2) < T1 Then
+            If U(0) + U(2) <= T1 Then
                 HK(9) = U(0) + U(2) - T2
                 HK(8) = I + 1
                 I5 = I + 1

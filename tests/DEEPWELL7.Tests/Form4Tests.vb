@@ -33,6 +33,15 @@ Public Class Form4Tests
         Assert.Equal(3000 * 4 * Math.Sqrt(k / 60), RecD(49), 9)
         Assert.Equal(3000 * 4 * Math.Sqrt(k / 60), RecD(323), 9)
         Assert.Equal(9999, NEW4)
+        ' The drawdown-range mean, drawn down to the aquifer's bottom: the same 13 m.
+        Put(80, 1.0)
+        WithForm(New Form4, Sub(f)
+                                FillTwoLayers(CType(f, Form4))
+                                Fill(f, "TextBox404", "13")
+                                Answer("Yes")
+                                CType(f, Form4).Button401.PerformClick()
+                            End Sub)
+        Assert.Equal(k, RecD(314), 12)
     End Sub
 
     <Fact>

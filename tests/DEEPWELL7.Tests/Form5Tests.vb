@@ -74,6 +74,19 @@ Public Class Form5Tests
     End Sub
 
     <Fact>
+    Public Sub ZeroPumpingTimeShowsItsMessageAndWritesNothing()
+        BasicData()
+        WithForm(New Form5, Sub(f)
+                                FillTwoLayers(CType(f, Form5))
+                                Fill(f, "TextBox510", "0")
+                                Answer("OK")
+                                CType(f, Form5).Button501.PerformClick()
+                            End Sub)
+        Assert.Equal({"揚水継続時間は0以上です"}, Messages)
+        Assert.Equal(0.0, RecD(1201))
+    End Sub
+
+    <Fact>
     Public Sub LoadShowsTheSavedLayerTable()
         BasicData()
         Put(1201, 5.0, 1202, 0.001, 1203, 10.0, 1204, 0.002, 304, 0.001, 305, 0.002, 302, 2.0, 303, 60.0,
@@ -107,6 +120,15 @@ Public Class Form5Tests
                             End Sub)
         ' The 4 m of drawdown: 3 m of layer 1 and 1 m of layer 2.
         Assert.Equal((0.001 * 3 + 0.002 * 1) / 4, RecD(314), 12)
+        ' Drawn down to the aquifer's bottom: all 3 m of layer 1 below the level and 10 m of layer 2.
+        Msg = MsgBoxResult.Ok
+        WithForm(New Form5, Sub(f)
+                                FillTwoLayers(CType(f, Form5))
+                                Fill(f, "TextBox503", "13")
+                                Answer("Yes")
+                                CType(f, Form5).Button501.PerformClick()
+                            End Sub)
+        Assert.Equal((0.001 * 3 + 0.002 * 10) / 13, RecD(314), 12)
     End Sub
 
     <Fact>
