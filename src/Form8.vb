@@ -22,6 +22,7 @@ Public Class Form8
         Me.Close()
         Dim frm9 As New Form9
         frm9.ShowDialog()
+        frm9.Dispose()
 
     End Sub
 
@@ -29,6 +30,7 @@ Public Class Form8
         Me.Close()
         Dim frm10 As New Form10
         frm10.ShowDialog()
+        frm10.Dispose()
         ' Set only once Form10's dialog has closed.
         Module1.frm10 = True
     End Sub
@@ -37,6 +39,7 @@ Public Class Form8
         Me.Close()
         Dim frm11 As New Form11
         frm11.ShowDialog()
+        frm11.Dispose()
 
     End Sub
 
@@ -44,6 +47,7 @@ Public Class Form8
         Me.Close()
         Dim frm12 As New Form12
         frm12.ShowDialog()
+        frm12.Dispose()
 
     End Sub
 
@@ -51,6 +55,7 @@ Public Class Form8
         Me.Close()
         Dim frm13 As New Form13
         frm13.ShowDialog()
+        frm13.Dispose()
 
     End Sub
 
@@ -66,6 +71,7 @@ Public Class Form8
         Me.Close()
         Dim frm21 As New Form21
         frm21.ShowDialog()
+        frm21.Dispose()
 
     End Sub
 End Class
