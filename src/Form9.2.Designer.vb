@@ -191,7 +191,7 @@ Partial Class Form9
         'Button902
         '
         Me.Button902.BackColor = System.Drawing.SystemColors.Control
-        Me.Button902.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Button902.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Button902.Location = New System.Drawing.Point(424, 8)
         Me.Button902.Name = "Button902"
         Me.Button902.Size = New System.Drawing.Size(88, 24)
