@@ -19,6 +19,7 @@ Partial Public Class Form9
                 ' Asks again until the entry is not below the calculated value.
                 Do
                     DAT1 = InputBox("ディープウエル設置本数を入力してください", "ディープウエル設置本数を入力", , 384, 344)
+                    If Not IsNumeric(DAT1) Then Exit Do
                     C(22) = DAT1
                     HTAN(11) = C(22)
                     If C(22) < C(21) Then MsgBox("ディープウエル設置本数は決定値以上を入力", , "ディープウエル設置本数の入力ミス")
@@ -33,6 +34,7 @@ Partial Public Class Form9
             If Msg = vbYes Then
                 Do
                     DAT1 = InputBox("ディープウエル設置本数を入力してください", "ディープウエル設置本数を入力", , 384, 344)
+                    If Not IsNumeric(DAT1) Then Exit Do
                     HTAN(11) = DAT1
                     C(22) = HTAN(11)
                     If HTAN(11) < HTAN(7) Then MsgBox("ディープウエル設置本数は決定値以上を入力", , "ディープウエル設置本数の入力ミス")

@@ -104,6 +104,15 @@ Public Class Form9Tests
                                 Run(f9.Label909, "OnClick", EventArgs.Empty)
                                 Assert.Equal(7.0, RecD(128))    ' C(22)
                                 Assert.Equal(7.0, RecD(76))     ' HTAN(11)
+                                ' An empty entry, as キャンセル gives, keeps the adopted counts on either page.
+                                Answer("Yes")
+                                Input("")
+                                Run(f9.Label909, "OnClick", EventArgs.Empty)
+                                Answer("Yes")
+                                Input("")
+                                f9.Button904.PerformClick()
+                                Assert.Equal(7.0, RecD(128))
+                                Assert.Equal(15.0, RecD(258))
                             End Sub)
     End Sub
 
