@@ -14,6 +14,7 @@ Partial Public Class Form9
 
                 Do
                     DAT1 = InputBox("ディープウエル設置本数を入力してください", "ディープウエル設置本数を入力", , 384, 344)
+                    If Not IsNumeric(DAT1) Then Exit Do
                     U(24) = DAT1
                     HTAN(11) = U(24)
 
@@ -36,6 +37,7 @@ Partial Public Class Form9
                 Do
                     DAT1 = InputBox("ディープウエル設置本数を入力してください", "ディープウエル設置本数を入力", , 384, 344)
 
+                    If Not IsNumeric(DAT1) Then Exit Do
                     U(24) = DAT1
                     HTAN(11) = U(24)
 
