@@ -507,7 +507,7 @@ Partial Public Class GOPRI
                             If SISUI = 1 Then
                                 .DrawString("       止水壁内の水位低下分布", FONTAP, Brushes.Black, 116, Y5)
                                 Y5 = Y5 + 32
-                                If GUN = 1 Then
+                                If DWCL = 1 Then
                                     .DrawString("Ｑｗ・ｌｎ（Ｒ'／ｘ）", FONTAP, Brushes.Black, (X5 + LINE10 + 6), Y5)
                                 Else
                                     .DrawString("Ｑo・f・ln（Ｒ'／ｘ）", FONTAP, Brushes.Black, (X5 + LINE10 + 6), Y5)
@@ -532,7 +532,7 @@ Partial Public Class GOPRI
 
                                 .DrawString("       止水壁外の水位低下分布", FONTAP, Brushes.Black, 116, Y5)
                                 Y5 = Y5 + 32
-                                If GUN = 1 Then
+                                If DWCL = 1 Then
                                     .DrawString("Ｑｗ・ｌｎ（Ｒ／ｘ）", FONTAP, Brushes.Black, (X5 + LINE10 + 6), Y5)
                                 Else
                                     .DrawString("Ｑo・f・ln（Ｒ／ｘ）", FONTAP, Brushes.Black, (X5 + LINE10 + 6), Y5)
@@ -551,7 +551,7 @@ Partial Public Class GOPRI
 
                                 .DrawString("2", FONTMP, Brushes.Black, (X5 + 98), Y5 + 4)
                             Else
-                                If GUN = 1 Then
+                                If DWCL = 1 Then
                                     .DrawString("Ｑｗ・ｌｎ（Ｒ／ｘ）", FONTAP, Brushes.Black, (X5 + LINE10 + 6), Y5)
                                 Else
                                     .DrawString("Ｑo・f・ln（Ｒ／ｘ）", FONTAP, Brushes.Black, (X5 + LINE10 + 6), Y5)
