@@ -133,7 +133,6 @@ LINE_1100:
             .DrawString("2", FONTMP, Brushes.Black, X5 + 202, Y5 - 2)
             .DrawLine(Pens.Black, X5 + 46, Y5 + 16, X5 + 282, Y5 + 16)
             If IDO <> 2 And IDO <> 3 Then GoTo LINE_1200
-            LINE3 = CInt(.MeasureString("Ｑo＝ ｌｎ（Ｒ）－１／ｎｄ・ｌｎ（ｘ1・ｘ2・・・ｘｎ）", FONTAP).Width)
             .DrawString(" ／ Γ ", FONTAP, Brushes.Black, X5 + LINE3 + 16, Y5 + 8)
 LINE_1200:
             ' The three spaces after each value are the slots for the squared exponents drawn over
