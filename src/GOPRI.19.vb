@@ -168,6 +168,7 @@ Partial Public Class GOPRI
                 ' The heading row is added here because this section does not reset Y5 to 1.32 in
                 ' as the 90° section does.
                 Y5 = Y5 + (0.32 * 100)
+                X5 = 1.88 * 100
                 If SE(12) = 0 Then
                     PTEXT(4) = "ウェルポイント工法便覧より Ｒ／Ｄ ＝ 1.5 として"
                     PTEXT(5) = SF2 & PR(186)
