@@ -21,6 +21,7 @@ Partial Public Class GOPRI
             ' by that variable's declared type. Each target's type must match what is stored
             ' at that record.
             FileOpen(filenum, savefile, OpenMode.Random)
+            Try
             ' These record numbers are the save file's layout. A value moved to another record
             ' must be changed in every read here, including the bulk PR loops below.
             FileGet(filenum, Z(0), 70)  '2015.12.1
@@ -531,7 +532,7 @@ Partial Public Class GOPRI
             PR(193) = Format$(SE(53), "##,##0.00000")
             PR(194) = Format$(SE(54), "###0")
 
-            PR(199) = Format$(C(25), "##,##0.00000")  '2016．4.18
+            PR(199) = Format$(C(34), "##,##0.00000")  '2016．4.18
 
             PR(258) = Format$(U(24), "##0")
             PR(259) = Format$(U(25), "0.00000000e+00")
@@ -632,7 +633,9 @@ Partial Public Class GOPRI
             End If
 
             ' All reads, including the bulk PR loops, must come before this close.
-            FileClose(filenum)
+            Finally
+                FileClose(filenum)
+            End Try
 
             WAKUSEN = 1
 
