@@ -22,9 +22,9 @@ Partial Public Class GOPRI
             ' right of x 20.
             .DrawString(Str(BPNON), FONTAP, Brushes.Black, 20, 1100)
             ' These starting values hold only when the sluice-valve block is skipped; then the
-            ' check-valve block draws at x 350 instead of 188.
+            ' check-valve block draws at x 188, as the sluice block does.
             Y5 = 100
-            X5 = 350
+            X5 = 188
             'スリース弁
             N7 = N1 + N2 + 1
             ' Symbol numbers come from the running counts N1..N3. For example, N1 = 2, N2 = 1, N3
@@ -245,7 +245,8 @@ Partial Public Class GOPRI
             SF7 = Format(N8, "hf#")
             SF8 = Format(N8, "n#")
             Sf9 = Format(N8, "Hf#")
-            ' This legend is drawn whether or not the check-valve block above ran.
+            ' This legend is drawn only when the check-valve block above ran.
+            If SE(9) > 0 Then
             .DrawString("ここに、", FONTAP, Brushes.Black, 184, Y5)
             .DrawString(SF6, FONTAP, Brushes.Black, 255, Y5, stringFormat02)
             .DrawString("：キャッチ弁の損失係数", FONTAP, Brushes.Black, 258, Y5)
@@ -267,6 +268,7 @@ Partial Public Class GOPRI
             .DrawString(Sf9, FONTAP, Brushes.Black, 255, Y5 + 40, stringFormat02)
             .DrawString("：キャッチ弁の損失水頭（ｍ）", FONTAP, Brushes.Black, 258, Y5 + 40)
             Y5 = Y5 + 72
+            End If
         End With
     End Sub
 End Class
