@@ -247,7 +247,7 @@ Partial Public Class GOPRI
             Call .DrawString("ここに、", FONTAP, Brushes.Black, 184, Y5)
 
             Call .DrawString("Ｑp", FONTAP, Brushes.Black, 255, Y5, stringFormat02)
-            Call .DrawString("：スクリーンの可能揚水量（ｍ3/sec）", FONTAP, Brushes.Black, 258, Y5)
+            Call .DrawString("：スクリーンの可能揚水量（ｍ3/min）", FONTAP, Brushes.Black, 258, Y5)
 
             Call .DrawString("ｑb", FONTAP, Brushes.Black, 255, Y5 + 20, stringFormat02)
             Call .DrawString("：設計必要揚水量（ｍ3/min）", FONTAP, Brushes.Black, 258, Y5 + 20)
