@@ -176,7 +176,7 @@ Partial Public Class GOPRI
                     Case 0.0065 To 0.0565
                         ' 0.34375 is 11/32, the same exponent drawn as the "11/32" superscript
                         ' below. Change the two together.
-                        PP = Math.Sqrt(8.41 * (SE(36) ^ 0.34375)) : SF3 = Format(PP, " ##0.00000")
+                        PP = 8.41 * (SE(36) ^ 0.34375) : SF3 = Format(PP, " ##0.00000")
                         PTEXT(5) = "0.0065 cm ≦ ｄ ≦ 0.0565 cm" : PTEXT(6) = "ｕc  ＝ 8.41ｄ "
                         PTEXT(7) = "ｕc2" : PTEXT(8) = "ｕc2 ＝ 8.41ｄ "
                         PTEXT(9) = " ＝ 8.41 × " + PR(176)
@@ -215,7 +215,7 @@ Partial Public Class GOPRI
                     Case 0.118 To 0.303
                         ' 0.96875 is 31/32, matching the "31/32" superscript drawn below. Keep
                         ' both in step.
-                        PP = Math.Sqrt(134.6 * (SE(36) ^ 0.96875)) : SF3 = Format(PP, " ##0.00000")
+                        PP = 134.6 * (SE(36) ^ 0.96875) : SF3 = Format(PP, " ##0.00000")
                         PTEXT(5) = "0.118 cm ≦ ｄ ≦ 0.303 cm" : PTEXT(6) = "ｕc  ＝ 134.6ｄ "
                         PTEXT(7) = "ｕc2" : PTEXT(8) = "ｕc2 ＝ 134.6ｄ "
                         PTEXT(9) = " ＝ 134.6 × " + PR(176)

@@ -155,4 +155,15 @@ Public Class GopriTests
                                 Assert.Equal(0, CType(f, GOPRI).ListBox1.Items.Count)
                             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TheScreenPageWorksOutTheSquaredCriticalVelocityOfTheGrainSize()
+        WriteProject(True)
+        Put(176, 0.01)
+        WithForm(New GOPRI, Sub(f)
+                                Render(CType(f, GOPRI).PrintDocument34)
+                                ' Iwagaki, 0.0065 cm ≦ d ≦ 0.0565 cm: uc² = 8.41·d^(11/32).
+                                Assert.Equal(" ＝ " & Format(8.41 * 0.01 ^ 0.34375, " ##0.00000") & " cm2", PTEXT(12))
+                            End Sub)
+    End Sub
 End Class
