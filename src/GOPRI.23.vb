@@ -90,6 +90,7 @@ Partial Public Class GOPRI
             .DrawString("FL", FONTAP, Brushes.Black, 340, 920)
             .DrawLine(Pens.Black, 132, 1000, 660, 1000)
         End With
+        DASH.Dispose()
     End Sub
 
     ''' <summary>
@@ -185,6 +186,7 @@ Partial Public Class GOPRI
             .DrawLine(Pens.Black, VIEWX(11), VIEWY(2), VIEWX(11), VIEWY(0))
             .DrawString(PTEXT(20), FONTAP, Brushes.Black, VIEWX(12), (VIEWY(5) + VIEWY(0)) / 2)
         End With
+        DASH.Dispose()
     End Sub
 
     ''' <summary>

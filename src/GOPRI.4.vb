@@ -556,6 +556,7 @@ Partial Public Class GOPRI
             ' Each axis runs 4 pixels past the origin so the crossing shows.
             .DrawLine(LINEX, PLANX - 4, PLANY, PLANX + PLANX1, PLANY)       'X軸
             .DrawLine(LINEX, PLANX, PLANY - PLANY1, PLANX, PLANY + 4)       'Y軸
+            LINEX.Dispose()
             .DrawString("X", FONTAP, Brushes.Black, PLANX + PLANX1 - 8, PLANY + 8)
             .DrawString("Y", FONTAP, Brushes.Black, PLANX - 12, PLANY - PLANY1 + 8)
 
