@@ -21,6 +21,9 @@ Partial Public Class GOPRI
         FONTA = FontDialogA.Font
         FONTB = FontDialogB.Font
         FONTC = FontDialogC.Font
+        If FONTAP IsNot Nothing Then FONTAP.Dispose()
+        If FONTSP IsNot Nothing Then FONTSP.Dispose()
+        If FONTMP IsNot Nothing Then FONTMP.Dispose()
         FONTAP = New System.Drawing.Font("MS UI Gothic", 11, System.Drawing.FontStyle.Regular)
         FONTSP = New System.Drawing.Font("MS UI Gothic", 14, System.Drawing.FontStyle.Regular)
         FONTMP = New System.Drawing.Font("MS UI Gothic", 9, System.Drawing.FontStyle.Regular)
