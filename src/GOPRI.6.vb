@@ -189,12 +189,12 @@ Partial Public Class GOPRI
             If Not D(13) > 18 Then
 
                 PLANX = 160
-                ' With D(5) = 10 the settings are PLANY = 956, PLANY1 = 568 and PLANSIZEY = 418.
-                PLANY = 1020 - (18 - D(5)) * 8
+                ' With D(13) = 10 the settings are PLANY = 956, PLANY1 = 568 and PLANSIZEY = 418.
+                PLANY = 1020 - (18 - D(13)) * 8
                 PLANX1 = 550
-                PLANY1 = 600 - (18 - D(5)) * 4
+                PLANY1 = 600 - (18 - D(13)) * 4
                 PLANSIZEX = 450
-                PLANSIZEY = 450 - (18 - D(5)) * 4
+                PLANSIZEY = 450 - (18 - D(13)) * 4
                 PLAN(e.Graphics)
                 WELL(e.Graphics)
                 .DrawString("図－1.3.1　ディープウエル設置位置", FONTAP, Brushes.Black, 252, PLANY + 28)
