@@ -617,9 +617,9 @@ Partial Public Class GOPRI
 
                         ' The superscript x offsets come from measuring prefixes of the numerator.
                         ' The drawn string keeps single spaces where the "2"s go.
-                        LINE4 = draw.MeasureString("π・ｋ（Ｈ2－ｈ2）", FONTAP).Width
-                        LINE6 = draw.MeasureString("π・ｋ（Ｈ ", FONTAP).Width
-                        LINE7 = draw.MeasureString("π・ｋ（Ｈ －ｈ ", FONTAP).Width
+                        LINE4 = draw.MeasureString("π・ｋ・（Ｈ2－ｈ2）", FONTAP).Width
+                        LINE6 = draw.MeasureString("π・ｋ・（Ｈ ", FONTAP).Width
+                        LINE7 = draw.MeasureString("π・ｋ・（Ｈ －ｈ ", FONTAP).Width
 
                         draw.DrawString("π・ｋ・（Ｈ －ｈ ）", FONTAP, Brushes.Black, TABSET(5) + LINE3 + LINE4 / 2, Y5, stringFormat01)
                         draw.DrawString("2", FONTMP, Brushes.Black, TABSET(5) + LINE3 + LINE6, Y5 - 2)
@@ -755,7 +755,7 @@ Partial Public Class GOPRI
                         LINE8 = draw.MeasureString(" 3.14×" & DAT101 & "×(" & PR(40) & "  ", FONTAP).Width
                         LINE9 = draw.MeasureString(" 3.14×" & DAT101 & "×(" & PR(40) & "   －" & PR(0) & " ", FONTAP).Width
 
-                        LINE16 = draw.MeasureString(" " & PR(293) & "＋0.5×" & PR(43) & " ", FONTAP).Width
+                        LINE16 = draw.MeasureString(" " & PR(293) & "＋0.5×" & PR(118) & " ", FONTAP).Width
                         LINE17 = draw.MeasureString(" 2×" & PR(0) & "－" & PR(293) & " ", FONTAP).Width
                         ' The first numeric fraction is measured with " 2 " standing in for the
                         ' superscripts, plus 10, to place the first root term after it.
@@ -902,7 +902,7 @@ Partial Public Class GOPRI
 
             LINE1 = draw.MeasureString(PTEXT(26), FONTAP).Width
             LINE2 = draw.MeasureString(PTEXT(25), FONTAP).Width
-            LINE3 = draw.MeasureString(PR(58), FONTAP).Width
+            LINE3 = draw.MeasureString(PR(265), FONTAP).Width
 
             draw.DrawString("r  ・ｓ", FONTAP, Brushes.Black, X5 + 78, Y5, stringFormat01)
             draw.DrawString("2", FONTMP, Brushes.Black, X5 + 70, Y5 - 2)
@@ -911,9 +911,9 @@ Partial Public Class GOPRI
             draw.DrawLine(Pens.Black, X5 + 44, Y5 + 16, X5 + 112, Y5 + 16)
 
             draw.DrawString(PTEXT(25), FONTAP, Brushes.Black, X5 + 48 + LINE1 / 2, Y5 + 48, stringFormat01)
-            ' Subtracting the width of PR(58) from the whole numerator places the superscript 2 in
-            ' the spaces left after PR(265).
-            draw.DrawString("2", FONTMP, Brushes.Black, X5 + 44 + LINE2 - LINE3, Y5 + 46)
+            ' Adding the width of PR(265) to the left edge of the centred numerator places the
+            ' superscript 2 in the spaces left after PR(265).
+            draw.DrawString("2", FONTMP, Brushes.Black, X5 + 48 + (LINE1 - LINE2) / 2 + LINE3, Y5 + 46)
             draw.DrawString("＝", FONTAP, Brushes.Black, X5 + 20, Y5 + 56)
             draw.DrawLine(Pens.Black, X5 + 44, Y5 + 64, X5 + 48 + LINE1, Y5 + 64)
             draw.DrawString(PTEXT(26), FONTAP, Brushes.Black, X5 + 48 + LINE1 / 2, Y5 + 64, stringFormat01)
