@@ -263,12 +263,12 @@ Partial Public Class GOPRI
                     DAT1 = "     は、ｎｄ＝" + PR(258) + "本とする。"
                 End If
             ElseIf D(0) = 1 Then
-                .DrawString(PR(126), FONTAP, Brushes.Black, X6 + 90 + LINE2 / 2.0#, Y5 + 16, stringFormat01)
-                DAT1 = "     は、ｎｄ＝" + PR(90) + "本とする。"
+                .DrawString(PR(90), FONTAP, Brushes.Black, X6 + 90 + LINE2 / 2.0#, Y5 + 16, stringFormat01)
+                DAT1 = "     は、ｎｄ＝" + PR(128) + "本とする。"
 
             Else
                 .DrawString(PR(256), FONTAP, Brushes.Black, X6 + 90 + LINE2 / 2.0#, Y5 + 16, stringFormat01)
-                DAT1 = "     は、ｎｄ＝" + PR(90) + "本とする。"
+                DAT1 = "     は、ｎｄ＝" + PR(258) + "本とする。"
             End If
             .DrawString(PTEXT(14), FONTAP, Brushes.Black, X5 + 24, Y5 + 48)
             ' All following positions are relative to Y5, so the whole lower block moves down

@@ -140,6 +140,10 @@ Public Class WholeProjectTests
                                 doc.Print()
                                 Assert.NotEmpty(preview.GetPreviewPageInfo())
                             Next
+                            ' Section 3 states nd and q, and prints Qw = nd × q with the same two.
+                            Render(g.PrintDocument19)
+                            Assert.Equal("     は、ｎｄ＝8本とする。", DAT1)
+                            Assert.Equal("Ｑｗ＝　nd × ｑ ＝　8 × " & Format(q, "###,##0.000"), PTEXT(15))
                         End Sub)
         Assert.Equal({"基本データはOKですか", "仮想井戸半径はOKですか", "透水係数の平均値はOKですか", "ポンプの選定ＯＫ"}, Messages)
     End Sub
