@@ -60,7 +60,7 @@ Partial Public Class Form12
         Next I
         For I = 12 To 29
             ' Records 118 to 135 hold C(12) to C(29).
-            J = I + 98 + 8
+            J = I + 106
             FileGet(filenum, C(I), J)
         Next I
         For I = 14 To 36

@@ -27,9 +27,8 @@ Partial Public Class Form9
                 ' For example, 1234 shows as "1,234".
                 TextBox911.Text = Format(C(22), "###,##0")
             End If
-            FilePut(filenum, C(22), &H80)          '計算データ128
-            ' Record number 5 * 15 + 1 = 76.
-            FilePut(filenum, HTAN(11), 5 * 15 + 1)         'HTTAN
+            FilePut(filenum, C(22), 128)          '計算データ128
+            FilePut(filenum, HTAN(11), 76)         'HTTAN
         Else
             If Msg = vbYes Then
                 Do
@@ -41,8 +40,8 @@ Partial Public Class Form9
                 Loop While HTAN(11) < HTAN(7)
                 TextBox911.Text = Format(HTAN(11), "###,##0")
             End If
-            FilePut(filenum, C(22), &H80)          '計算データ128
-            FilePut(filenum, HTAN(11), 5 * 15 + 1)         'HTTAN
+            FilePut(filenum, C(22), 128)          '計算データ128
+            FilePut(filenum, HTAN(11), 76)         'HTTAN
         End If
         FileClose(filenum)
     End Sub

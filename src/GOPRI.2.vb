@@ -97,20 +97,20 @@ Partial Public Class GOPRI
             Next I
 
             For I = 0 To 11
-                ' I + 70 - 32 is I + 38, so C(0..11) come from records 38..49.
-                J = I + 70 - 32
+                ' C(0..11) come from records 38..49.
+                J = I + 38
                 FileGet(filenum, C(I), J)
             Next I
 
             For I = 0 To 13
-                ' I + 50, so U(0..13) come from records 50..63.
-                J = I + 70 - 20
+                ' U(0..13) come from records 50..63.
+                J = I + 50
                 FileGet(filenum, U(I), J)
             Next I
 
             For I = 11 To 15
-                ' I + 53, so D(11..15) come from records 64..68.
-                J = I + 88 - 35
+                ' D(11..15) come from records 64..68.
+                J = I + 53
                 FileGet(filenum, D(I), J)
             Next I
 
@@ -121,8 +121,8 @@ Partial Public Class GOPRI
             Next I
 
             For I = 8 To 14
-                ' I + 65, so HTAN(8..14) come from records 73..79.
-                J = I + 92 - 27
+                ' HTAN(8..14) come from records 73..79.
+                J = I + 65
                 FileGet(filenum, HTAN(I), J)
             Next I
 
