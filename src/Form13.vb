@@ -266,7 +266,7 @@ Public Class Form13
         If (nCode = HCBT_ACTIVATE) Then
             ' Keeps the box's size and z-order and does not activate it; only the position
             ' changes.
-            SetWindowPos(wParam, New System.IntPtr(0), LINE19, LINE20, 0, 0, SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
+            SetWindowPos(wParam, IntPtr.Zero, LINE19, LINE20, 0, 0, SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
             UnhookWindowsHookEx(intHookProcHandle)
         End If
         CBTProc = 0
@@ -277,7 +277,7 @@ Public Class Form13
         ' Only digits and "." reach the box. Enter is also swallowed, but it still moves focus on.
         If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "." Then e.Handled = True
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox1304.Focus()
         End If
     End Sub
@@ -285,7 +285,7 @@ Public Class Form13
     Private Sub TextBox1304_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1304.KeyPress
         If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "." Then e.Handled = True
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Button1303.Focus()
         End If
     End Sub

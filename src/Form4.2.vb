@@ -632,14 +632,14 @@ Partial Public Class Form4
         End If
 
 
-        ' The CBT hook (hook id 5) is installed on this thread just before the question box so
+        ' The CBT hook (WH_CBT) is installed on this thread just before the question box so
         ' CBTProc sees that box being created. If the hook fails, no question is asked and Msg
         ' keeps its earlier value, so the save goes ahead unless that value is 7.
-        intHangle = GetWindowLong(Me.Handle, -6)
+        intHangle = GetWindowLong(Me.Handle, GWL_HINSTANCE)
         intThreadId = GetCurrentThreadId()
 
         CBTProcDelegate = AddressOf CBTProc
-        intHookProcHandle = SetWindowsHookEx(5, CBTProcDelegate, intHangle, intThreadId)
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, CBTProcDelegate, intHangle, intThreadId)
         If intHookProcHandle <> 0 Then
             Msg = MsgBox("透水係数の平均値はOKですか", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "入力値の確認")
         End If

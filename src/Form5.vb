@@ -371,7 +371,7 @@ Partial Public Class Form5
         If (nCode = HCBT_ACTIVATE) Then
             ' Keeps the box's size and z-order and does not activate it; only the position
             ' changes.
-            SetWindowPos(wParam, New System.IntPtr(0), LINE19, LINE20, 0, 0, SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
+            SetWindowPos(wParam, IntPtr.Zero, LINE19, LINE20, 0, 0, SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
             UnhookWindowsHookEx(intHookProcHandle)
         End If
         CBTProc = 0

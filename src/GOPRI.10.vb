@@ -322,8 +322,8 @@ Partial Public Class GOPRI
                             ' where Ｗ stands above, PR(41) where Ｂ stands, and PR(118) where ｒ
                             ' stands. π is printed as 3.14.
                             Y5 = Y5 + 44
-                            LINE8 = .MeasureString(Chr(32) & PR(317) & Chr(32), FONTAP).Width
-                            LINE9 = .MeasureString(Chr(32) & "3.14 × " & PR(317) & Chr(32), FONTAP).Width
+                            LINE8 = .MeasureString(" " & PR(317) & " ", FONTAP).Width
+                            LINE9 = .MeasureString(" 3.14 × " & PR(317) & " ", FONTAP).Width
                             ' These widths include the printed text of PR(317), so a longer value
                             ' of W pushes the root and cosine parts to the right instead of
                             ' letting them overlap.
@@ -331,8 +331,8 @@ Partial Public Class GOPRI
                             LINE11 = LINE10 + 12
                             LINE12 = .MeasureString("Ｇ ＝ " & PR(317) & "× { 1 + 7 ×       2× " & PR(317) & "  ", FONTAP).Width
                             LINE13 = .MeasureString("Ｇ ＝ " & PR(317) & "× { 1 + 7 ×       2× " & PR(317) & "   × COS ( ", FONTAP).Width
-                            LINE14 = .MeasureString("Ｇ ＝ " & PR(317) & "× { 1 + 7 ×       2× " & PR(317) & "   × COS ( 3.14×" & PR(317) & Chr(32), FONTAP).Width
-                            LINE15 = .MeasureString(Chr(32) & "2× " & PR(317) & Chr(32), FONTAP).Width
+                            LINE14 = .MeasureString("Ｇ ＝ " & PR(317) & "× { 1 + 7 ×       2× " & PR(317) & "   × COS ( 3.14×" & PR(317) & " ", FONTAP).Width
+                            LINE15 = .MeasureString(" 2× " & PR(317) & " ", FONTAP).Width
 
                             .DrawString(PR(317), FONTAP, Brushes.Black, (X5 + LINE7) + LINE8 / 2, Y5, stringFormat01)
                             .DrawString(PR(118), FONTAP, Brushes.Black, (X5 + LINE11) + LINE15 / 2, Y5, stringFormat01)
@@ -349,7 +349,7 @@ Partial Public Class GOPRI
 
                             .DrawString(PR(41), FONTAP, Brushes.Black, (X5 + LINE7 + LINE8 / 2), Y5 + 20, stringFormat01)
                             .DrawString(" 2× " & PR(317), FONTAP, Brushes.Black, (X5 + LINE11 + LINE15 / 2), Y5 + 20, stringFormat01)
-                            .DrawString(" 2× " & PR(41) & Chr(32), FONTAP, Brushes.Black, (X5 + LINE13 + LINE9 / 2), Y5 + 20, stringFormat01)
+                            .DrawString(" 2× " & PR(41) & " ", FONTAP, Brushes.Black, (X5 + LINE13 + LINE9 / 2), Y5 + 20, stringFormat01)
 
                             .DrawLine(Pens.Black, X5 + LINE10, Y5 + 36, X5 + LINE10 + 4, Y5 + 40)
                             .DrawLine(Pens.Black, X5 + LINE10 + 4, Y5 + 40, X5 + LINE10 + 8, Y5 - 2)
