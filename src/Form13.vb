@@ -96,8 +96,7 @@ Public Class Form13
 
     Private Sub Button1302_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1302.Click
         Msg = MsgBox("入出力選択画面に戻りますか", MsgBoxStyle.YesNo, "選択画面に戻る")
-        ' 6 is the Yes reply.
-        If Msg = 6 Then
+        If Msg = MsgBoxResult.Yes Then
             FileClose(filenum)
             Me.Close()
             Exit Sub
@@ -133,19 +132,19 @@ Public Class Form13
         ComboBox1301.DroppedDown = True             'コンボボックス展開（キーボード入力も可能）
 
         PONP = ComboBox1301.Text
-        Msg = 7
+        Msg = MsgBoxResult.No
 
-        ' Msg starts at 7, so the body runs at least once.
-        Do While Msg = 7
+        ' Msg starts at No, so the body runs at least once.
+        Do While Msg = MsgBoxResult.No
 
             If PONP = "入力" Then
 1110:           PONP = InputBox("揚水ポンプ名称を入力してください", "使用ポンプ名称の入力")
                 If PONP = "" Then
 1111:               Msg = MsgBox("名称を入力してください", , "入力の確認")
-                    If Msg = 1 Then GoTo 1110
+                    If Msg = MsgBoxResult.Ok Then GoTo 1110
                 Else
                     Msg = MsgBox("名称は" & PONP & "です", MsgBoxStyle.OkCancel, "入力の確認")
-                    If Msg = 2 Then GoTo 1110
+                    If Msg = MsgBoxResult.Cancel Then GoTo 1110
                 End If
                 TextBox1303.Text = PONP
 1112:           Try
@@ -155,17 +154,17 @@ Public Class Form13
                     D(17) = CDbl(DAT1)
                     If D(17) <= 0 Or DAT1 = "" Then
 1113:                   Msg = MsgBox("可能揚水量を入力してください", , "入力の確認")
-                        If Msg = 1 Then GoTo 1112
+                        If Msg = MsgBoxResult.Ok Then GoTo 1112
                     Else
                         ' Shows the parsed value, so an entry of "1.50" is confirmed as 1.5.
                         DAT1 = CStr(D(17))
                         Msg = MsgBox("可能揚水量は " & DAT1 & " m3/minです", MsgBoxStyle.OkCancel, "入力の確認")
-                        If Msg = 2 Then GoTo 1112
+                        If Msg = MsgBoxResult.Cancel Then GoTo 1112
                     End If
                     TextBox1304.Text = Format(D(17), "##0.000 m3/min")
                 Catch
                     Msg = MsgBox("可能揚水量を入力してください", , "入力の確認")
-                    If Msg = 1 Then GoTo 1112
+                    If Msg = MsgBoxResult.Ok Then GoTo 1112
                 End Try
             End If
             '
@@ -213,7 +212,7 @@ Public Class Form13
             End If
 
             ' Record 2 holds the pump name and record 706 holds its rate.
-            If Msg <> 7 Then
+            If Msg <> MsgBoxResult.No Then
                 FilePut(filenum, PONP, 2)
                 FilePut(filenum, D(17), 706)
             End If
@@ -222,9 +221,8 @@ Public Class Form13
 
             A = D(17)
 
-            ' 7 is the No reply. The dialog is cleared, closed and a fresh Form13 is shown
-            ' modally.
-            If Msg = 7 Then
+            ' No: the dialog is cleared, closed and a fresh Form13 is shown modally.
+            If Msg = MsgBoxResult.No Then
                 FileClose(filenum)
                 TextBoxCls()
                 Me.Close()

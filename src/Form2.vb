@@ -73,8 +73,8 @@ Public Class Form2
         End If
 
         Msg = MsgBox("基本データはOKですか", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "入力値の確認")
-        ' 7 is the No answer: nothing is saved and the entries stay for correction.
-        If Msg = 7 Then
+        ' No: nothing is saved and the entries stay for correction.
+        If Msg = MsgBoxResult.No Then
             Msg = 10
             Exit Sub
         End If

@@ -147,7 +147,7 @@ Public Class Form3
         Call KEKKA()
 
         Msg = MsgBox("仮想井戸半径はOKですか", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "入力値の確認")
-        If Msg = 7 Then
+        If Msg = MsgBoxResult.No Then
             Msg = 10
             Exit Sub
         End If

@@ -172,10 +172,9 @@ Partial Public Class Form4
                 Msg = MsgBox("止水壁の透水係数は0以上です", MsgBoxStyle.OkOnly, "止水壁の透水係数入力ミス")
             End If
         End If
-        ' MsgBox returns 1 for OK, so any range warning above ends the procedure here, after all
-        ' the warnings have been shown. Resetting Msg to 10 stops a later click from exiting on
-        ' this value.
-        If Msg = 1 Then
+        ' Any range warning above, answered OK, ends the procedure here, after all the warnings
+        ' have been shown. Resetting Msg to 10 stops a later click from exiting on this value.
+        If Msg = MsgBoxResult.Ok Then
             Msg = 10
             Exit Sub
         End If
@@ -634,7 +633,7 @@ Partial Public Class Form4
 
         ' The CBT hook (WH_CBT) is installed on this thread just before the question box so
         ' CBTProc sees that box being created. If the hook fails, no question is asked and Msg
-        ' keeps its earlier value, so the save goes ahead unless that value is 7.
+        ' keeps its earlier value, so the save goes ahead unless that value is No.
         intHangle = GetWindowLong(Me.Handle, GWL_HINSTANCE)
         intThreadId = GetCurrentThreadId()
 
@@ -644,8 +643,8 @@ Partial Public Class Form4
             Msg = MsgBox("透水係数の平均値はOKですか", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "入力値の確認")
         End If
 
-        ' 7 is the No answer. The user re-enters the values and nothing is saved.
-        If Msg = 7 Then
+        ' No: the user re-enters the values and nothing is saved.
+        If Msg = MsgBoxResult.No Then
             TextBoxCls1()
             Msg = 10
             FileClose(filenum)

@@ -104,9 +104,9 @@ Partial Public Class Form5
             KEISU(12) = 0
             KEISU(13) = 0
         End If
-        ' Msg is shared by every screen: an OK answered elsewhere (1) must not end this click below.
+        ' Msg is shared by every screen: an OK answered elsewhere must not end this click below.
         Msg = 10
-        ' These warnings do not stop the handler by themselves. The Msg = 1 check after them stops
+        ' These warnings do not stop the handler by themselves. The Ok check after them stops
         ' it once the warnings have been shown.
         If U(0) < 0 Then
             Msg = MsgBox("深さは+で入力です", , "地表面から初期水位までの深さ入力ミス")
@@ -146,7 +146,7 @@ Partial Public Class Form5
                 Msg = MsgBox("止水壁の透水係数は0以上です", , "止水壁の透水係数入力ミス")
             End If
         End If
-        If Msg = 1 Then
+        If Msg = MsgBoxResult.Ok Then
             ' Msg is reset so the OK result cannot also act as a later Yes/No answer.
             Msg = 10
             Exit Sub

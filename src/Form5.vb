@@ -95,9 +95,8 @@ Partial Public Class Form5
         If NEW5 = 999 Then
             If NEW2 <> 9999 Then
                 Msg = MsgBox("基本データが未入力です", , "データ入力不足")
-                ' An OK-only box returns 1 (Ok), so this branch runs whenever the box is
-                ' dismissed.
-                If Msg = 1 Then
+                ' An OK-only box returns Ok, so this branch runs whenever the box is dismissed.
+                If Msg = MsgBoxResult.Ok Then
                     FileClose(filenum)
                     ' If this form was opened with ShowDialog, setting DialogResult closes it once
                     ' Form2 returns.
