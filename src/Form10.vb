@@ -78,7 +78,7 @@ Public Class Form10
 #Region "定常状態の計算"
     ''' <summary>
     ''' Section 4, steady: 40 rows in equal steps from x = r (C(12)) to x = R (C(13)) with the
-    ''' formula GOPRI.10 prints for GUN and TEKIYOU; Q is Qw (C(26)) or Qo·f (C(19), HTAN(3)).
+    ''' formula GOPRI.DrawdownDistribution prints for GUN and TEKIYOU; Q is Qw (C(26)) or Qo·f (C(19), HTAN(3)).
     ''' </summary>
     Private Sub FORM10TEIZYOU()
         If DWCL = 1 Then
@@ -93,7 +93,7 @@ Public Class Form10
         C(28) = C(13)
         ' The bottom the Sx' legend names: the aquifer bottom H for single TEKIYOU 3, group
         ' TEKIYOU 1 and 3 and a fully penetrating well (IDO 1), otherwise the well bottom
-        ' (GOPRI.11 SVIEW(7) - C(1)).
+        ' (GOPRI.SectionViewAndPlannedLevelRate SVIEW(7) - C(1)).
         If TEKIYOU = 3 Or (GUN = 1 And TEKIYOU = 1) Or IDO = 1 Then
             H0 = C(2)
         ElseIf C(0) = 1 Then
@@ -156,7 +156,7 @@ Public Class Form10
     End Function
 
     ''' <summary>
-    ''' The group formula of GOPRI.10 and GOPRI.14: QQ/(2π·k·B)·{ln RR − (1/nd)·ln PX}·Γ when
+    ''' The group formula of GOPRI.DrawdownDistribution and GOPRI.DrawdownAtWellWalls: QQ/(2π·k·B)·{ln RR − (1/nd)·ln PX}·Γ when
     ''' HIATU, otherwise H − √(H² − QQ/(π·k)·{…}·Γ); Γ (SYUSEI) applies when IDO is 2 or 3.
     ''' Form11 uses it for the drawdown at each well.
     ''' </summary>

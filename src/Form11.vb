@@ -63,7 +63,7 @@ Public Class Form11
 
 #Region "定常状態の計算"
     ''' <summary>
-    ''' Sections 5 and 6, steady: Qb of the group formula (the expression of Form9.3), qb = f·Qb/nd
+    ''' Sections 5 and 6, steady: Qb of the group formula (the expression of Form9.Steady), qb = f·Qb/nd
     ''' and, for each well, x1·…·xn-1·rw, Sx, Hx = H − Sx, Lw and qo.
     ''' </summary>
     Private Sub FORM11TEIZYOU()
@@ -112,7 +112,7 @@ Public Class Form11
 
 #Region "非定常状態の計算"
     ''' <summary>
-    ''' The per-well rate Qbi = T·S/nd/(0.0796·Wi(u)) of Form9.5 (without f), u taken at each
+    ''' The per-well rate Qbi = T·S/nd/(0.0796·Wi(u)) of Form9.Unsteady (without f), u taken at each
     ''' well's distance W(1,i) from P. Form12 takes the same rates for its check points.
     ''' </summary>
     Friend Shared Function QBIKEISAN() As Double()

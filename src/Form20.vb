@@ -1,7 +1,7 @@
 Public Class Form20
     '
     ' 設備設計の入力。SE(N) はレコード 140 + N、テキストボックスは TextBox20NN（NN = N）。
-    ' 印刷（§4.設備設計、GOPRI.17～GOPRI.22）が読む入力項目。
+    ' 印刷（§4.設備設計）が読む入力項目。
     ' SE(44)（ｆ0）は SE(10) ≠ 0、SE(50)（ｕc）は SE(37) ≠ 0 のときだけ入力し、
     ' それ以外は設備の設計（Form21）が式で算定する。
     '
@@ -68,7 +68,7 @@ Public Class Form20
         Return Trim(Split(Split(Me.Controls.Find("Label20" & Format(N, "00"), True)(0).Text, "（")(0), "　")(0))
     End Function
 
-    ''' <summary>SE(N) の表示書式（印刷の PR(140 + N) と同じ、GOPRI.2.vb）。Form21 も使う。</summary>
+    ''' <summary>SE(N) の表示書式（印刷の PR(140 + N) と同じ、GOPRI.Load.vb）。Form21 も使う。</summary>
     Friend Shared Function FormatSE(ByVal N As Integer) As String
         Select Case N
             Case 6 To 13, 31, 37

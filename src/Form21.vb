@@ -1,7 +1,7 @@
 Public Class Form21
     '
     ' 設備の設計の計算。設備設計（Form20）の入力 SE(N)（レコード 140 + N）から、印刷
-    ' （§4.設備設計、GOPRI.18～GOPRI.22）の式で計算し、TextBox21NN（NN = N）に表示する。
+    ' （§4.設備設計）の式で計算し、TextBox21NN（NN = N）に表示する。
     ' OK で計算結果を書き込む。
     '
     Private ReadOnly SENO() As Integer = {2, 44, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24, 25, 26, 28, 1, 35, 50, 40, 53}
@@ -42,7 +42,7 @@ Public Class Form21
         SE(1) = (SE(33) / 100) * (SE(34) / 100) * Math.PI * SE(32) * SE(30)    'Ａ ＝ Ｋ・Ｐ・π・Ｄ1・Ｌ1
         SE(35) = (SE(53) / 60) / SE(1)                              'Ｖ ＝ ( qb/60 ) / Ａ
         If SE(37) = 0 Then
-            ' 岩垣公式（ｕc2 cm2/sec2、ｄ cm）。場合分けは印刷（GOPRI.22.vb）と同じ Select Case
+            ' 岩垣公式（ｕc2 cm2/sec2、ｄ cm）。場合分けは印刷（GOPRI.PipeHeadAndCriticalVelocity.vb）と同じ Select Case
             Select Case SE(36)
                 Case Is <= 0.0065
                     UC2 = 226 * SE(36)

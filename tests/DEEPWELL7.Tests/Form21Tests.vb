@@ -1,4 +1,4 @@
-''' <summary>Form21 設備の設計: the equipment design by the printed formulas (GOPRI.18..22).</summary>
+''' <summary>Form21 設備の設計: the equipment design by the printed formulas of §4.</summary>
 Public Class Form21Tests
     Private Const G2 As Double = 2 * 9.8
 

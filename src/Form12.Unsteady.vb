@@ -9,8 +9,8 @@ Partial Public Class Form12
     Private Sub FORM12HITEIZYOU()
         ' The planned drawdown S of the unsteady state.
         U(37) = U(2)
-        ' Sn = Σ Sni over the wells, Sni = 0.0796·Qbi·Wi(u)/T, ui = xni²·s/(4T·t) (GOPRI27), with
-        ' Wi(u) = Log(2.25/(4u)) and T = T(19), s = U(8), t = U(9) as in Form9.5. Qbi is Form11's
+        ' Sn = Σ Sni over the wells, Sni = 0.0796·Qbi·Wi(u)/T, ui = xni²·s/(4T·t) (GOPRI.DrawdownAtCheckPoints), with
+        ' Wi(u) = Log(2.25/(4u)) and T = T(19), s = U(8), t = U(9) as in Form9.Unsteady. Qbi is Form11's
         ' per-well rate T·S/nd/(0.0796·Wi(u)), its u taken at the distance W(1,i) from the planned
         ' point, so that Sn there comes out as S. A well on the point is skipped.
         Dim QBI() As Double = Form11.QBIKEISAN()
