@@ -279,7 +279,7 @@ Partial Public Class GOPRI
 
     End Sub
 
-    Private Sub Button6_Click_1(sender As System.Object, e As System.EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
         ' A Yes/No box returns only Yes or No, so WAKUSEN is always 1 (with frame lines) or 2
         ' (without them).
         Msg = (MsgBox("枠線有り", vbYesNo, "枠線の有無"))

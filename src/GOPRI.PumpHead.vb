@@ -5,7 +5,7 @@ Partial Public Class GOPRI
     ''' Draws the whole page in one call and never sets e.HasMorePages, so it prints one page per
     ''' print job.
     ''' </summary>
-    Private Sub PrintDocument27_PrintPage_1(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument27.PrintPage
+    Private Sub PrintDocument27_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument27.PrintPage
         Dim g As Graphics = e.Graphics
 
         ' Incremented before PageNomber so the page number drawn is this page's.
