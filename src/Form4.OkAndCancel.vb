@@ -162,13 +162,7 @@ Partial Public Class Form4
             If KEISU(15) < 0 Then
                 Msg = MsgBox("止水壁の深さは0以上です", MsgBoxStyle.OkOnly, "止水壁の深さ入力ミス")
             End If
-            ' C(2) is only reassigned at 534, so this check uses the value C(2) held when the
-            ' button was clicked.
-            If KEISU(15) < C(1) + C(2) Then
-                SISUIHEKI = Str(C(1) + C(2))
-                Msg = MsgBox("止水壁の深さは難透水層に貫入して下さい 必要深さ=" & SISUIHEKI & "m 以上", MsgBoxStyle.OkOnly, "止水壁の深さ入力ミス")
-            End If
-            If KEISU(12) < 0 Then
+            If KEISU(12) <= 0 Then
                 Msg = MsgBox("止水壁の透水係数は0以上です", MsgBoxStyle.OkOnly, "止水壁の透水係数入力ミス")
             End If
         End If
@@ -312,6 +306,10 @@ Partial Public Class Form4
         For I = 0 To 9
             T1 = T1 + DT(I, 0)
         Next I
+        If T1 < C(1) + C(4) Then
+            Msg = MsgBox("地層の層厚の合計は地表面から計画水位低下量以上が必要です", MsgBoxStyle.OkOnly, "層厚の厚さ等の入力ミス")
+            Exit Sub
+        End If
         For I = 0 To 9
             If DT(I, 0) <= 0 Then
                 Exit For
@@ -500,8 +498,7 @@ Partial Public Class Form4
         T1 = 0
         ' Finds the layer holding the initial level. HK(4) is that layer's part below the level,
         ' and I3 is its 1-based index. Because the test is strict, a level exactly on a boundary
-        ' falls in the lower layer. I3 stays 0 when C(1) is at or below the bottom of the last
-        ' layer.
+        ' falls in the lower layer.
         For I = 0 To I1 - 1
             T1 = T1 + DT(I, 0)
             If C(1) < T1 Then
@@ -539,14 +536,14 @@ Partial Public Class Form4
                 If I = 1 Then
                     HDW(I) = C(4)
                 Else
-                    HDW(I) = C(1) + C(4) - HS(I - 2)
+                    HDW(I) = C(1) + C(4) - Math.Max(HS(I - 2), C(1))
                 End If
                 Exit For
             End If
             If I = 1 Then
                 HDW(I) = HS(I - 1) - C(1)
             Else
-                HDW(I) = HS(I - 1) - HS(I - 2)
+                HDW(I) = HS(I - 1) - Math.Max(HS(I - 2), C(1))
             End If
         Next I
         HK(3) = 0
@@ -573,6 +570,14 @@ Partial Public Class Form4
             End If
         End If
         C(2) = HK(0)
+        ' The wall must reach the bottom of the layers, C(1) + C(2), known only from here on.
+        If SISUI = 1 Then
+            If KEISU(15) < C(1) + C(2) Then
+                SISUIHEKI = Str(C(1) + C(2))
+                Msg = MsgBox("止水壁の深さは難透水層に貫入して下さい 必要深さ=" & SISUIHEKI & "m 以上", MsgBoxStyle.OkOnly, "止水壁の深さ入力ミス")
+                Exit Sub
+            End If
+        End If
         C(3) = 0
         ' When C(0) = 1, layer 1 is left out of the aquifer thickness. Zero-permeability layers
         ' are never counted.
@@ -658,7 +663,6 @@ Partial Public Class Form4
         End If
         If SISUI = 1 Then
             ' Example: D(4) = 10, wall 0.5, C(8) = 0.006, KEISU(13) = 0.002 give 1.05^2 = 1.1025.
-            ' A wall permeability of zero makes S7 a Double division by zero.
             S6 = (D(4) + KEISU(14)) / D(4)
             S7 = (C(8) - KEISU(13)) / KEISU(13)
             MIKAKE = S6 ^ S7

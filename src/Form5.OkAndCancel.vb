@@ -142,7 +142,7 @@ Partial Public Class Form5
             If KEISU(15) < 0 Then
                 Msg = MsgBox("止水壁の深さは0以上です", , "止水壁の深さ入力ミス")
             End If
-            If KEISU(12) < 0 Then
+            If KEISU(12) <= 0 Then
                 Msg = MsgBox("止水壁の透水係数は0以上です", , "止水壁の透水係数入力ミス")
             End If
         End If
@@ -536,14 +536,14 @@ Partial Public Class Form5
                 If I = 1 Then
                     HDW(I) = U(2)
                 Else
-                    HDW(I) = U(0) + U(2) - HS(I - 2)
+                    HDW(I) = U(0) + U(2) - Math.Max(HS(I - 2), U(0))
                 End If
                 Exit For
             Else
                 If I = 1 Then
                     HDW(I) = HS(I - 1) - U(0)
                 Else
-                    HDW(I) = HS(I - 1) - HS(I - 2)
+                    HDW(I) = HS(I - 1) - Math.Max(HS(I - 2), U(0))
                 End If
             End If
         Next I

@@ -42,6 +42,14 @@ Public Class Form4Tests
                                 CType(f, Form4).Button401.PerformClick()
                             End Sub)
         Assert.Equal(k, RecD(314), 12)
+        ' A level 7 m deep, in layer 2, drawn down 2 m: the range lies in layer 2 alone.
+        WithForm(New Form4, Sub(f)
+                                FillTwoLayers(CType(f, Form4))
+                                Fill(f, "TextBox401", "7", "TextBox404", "2")
+                                Answer("Yes")
+                                CType(f, Form4).Button401.PerformClick()
+                            End Sub)
+        Assert.Equal(0.002, RecD(314), 12)
     End Sub
 
     <Fact>
@@ -73,6 +81,34 @@ Public Class Form4Tests
                             End Sub)
         Assert.Equal({"第2層の透水係数は数値を入力してください"}, Messages)
         Assert.Equal(0.0, RecD(1201))
+        ' A level at the layers' bottom (15 m) leaves no layer to draw down.
+        WithForm(New Form4, Sub(f)
+                                FillTwoLayers(CType(f, Form4))
+                                Fill(f, "TextBox401", "15")
+                                Answer()
+                                CType(f, Form4).Button401.PerformClick()
+                            End Sub)
+        Assert.Equal("地層の層厚の合計は地表面から計画水位低下量以上が必要です", Messages.Last())
+        Assert.Equal(0.0, RecD(1201))
+    End Sub
+
+    <Fact>
+    Public Sub WallMustReachBelowTheLayersAndBePermeable()
+        BasicData()
+        Put(7, 20.0, 319, 1)
+        D(4) = 20 : C(2) = 0
+        Msg = MsgBoxResult.Ok
+        ' The layers reach 15 m deep, so a 10 m wall is too short, and a wall of k = 0 has no factor.
+        For Each wall In {({"10", "0.0005"}), ({"16", "0"})}
+            WithForm(New Form4, Sub(f)
+                                    FillTwoLayers(CType(f, Form4))
+                                    Fill(f, "TextBox25", "0.5", "TextBox26", wall(0), "TextBox24", wall(1))
+                                    Answer()
+                                    CType(f, Form4).Button401.PerformClick()
+                                End Sub)
+        Next
+        Assert.Equal({"止水壁の深さは難透水層に貫入して下さい 必要深さ= 15m 以上", "止水壁の透水係数は0以上です"}, Messages)
+        Assert.Equal(0.0, RecD(326))
     End Sub
 
     <Fact>

@@ -40,6 +40,15 @@ Public Class Form5Tests
         Assert.Equal(k, RecD(314), 12)
         Assert.Equal(Math.Sqrt(4 * t * 1440 * u / 0.1), RecD(61), 9)
         Assert.Equal(9999, NEW5)
+        ' The drawdown-range mean of a level 7 m deep, in layer 2, drawn down 2 m: layer 2 alone.
+        Put(80, 1.0)
+        WithForm(New Form5, Sub(f)
+                                FillTwoLayers(CType(f, Form5))
+                                Fill(f, "TextBox501", "7", "TextBox503", "2")
+                                Answer("Yes")
+                                CType(f, Form5).Button501.PerformClick()
+                            End Sub)
+        Assert.Equal(0.002, RecD(314), 12)
     End Sub
 
     <Fact>
@@ -141,7 +150,13 @@ Public Class Form5Tests
                                 Dim f5 = CType(f, Form5)
                                 Assert.True(f5.TextBox24.Visible AndAlso f5.TextBox25.Visible AndAlso f5.TextBox26.Visible)
                                 FillTwoLayers(f5)
-                                Fill(f, "TextBox25", "0.5", "TextBox26", "16", "TextBox24", "0.0005")
+                                ' A wall of k = 0 has no apparent-radius factor.
+                                Fill(f, "TextBox25", "0.5", "TextBox26", "16", "TextBox24", "0")
+                                Answer()
+                                f5.Button501.PerformClick()
+                                Assert.Equal("止水壁の透水係数は0以上です", Messages.Last())
+                                Assert.Equal(0.0, RecD(322))
+                                Fill(f, "TextBox24", "0.0005")
                                 Answer("Yes")
                                 f5.Button501.PerformClick()
                             End Sub)
